@@ -1,0 +1,4 @@
+Partial Class Configration_form
+    Inherits System.Windows.Forms.Form
+
+End Class

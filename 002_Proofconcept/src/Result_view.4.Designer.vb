@@ -1,0 +1,54 @@
+Partial Class Result_view
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents disguised_type As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents disguised_path As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents disguised_modified As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents disguised_size As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents p_enternet As Boot.UI.SimpleTabPage
+    Friend WithEvents CheckBox_internet_cooki As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_internet_action As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_internet_temporary As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridView_cookie As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel_temporary_internet As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents DataGridView_url As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView_url_info As System.Windows.Forms.DataGridView
+    Friend WithEvents p_text As Boot.UI.SimpleTabPage
+    Friend WithEvents sort_data_text As System.Windows.Forms.CheckBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents sort_size_text As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_obsc_text As System.Windows.Forms.CheckBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents sort_path_text As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents sort_type_text As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_alph_text As System.Windows.Forms.CheckBox
+    Friend WithEvents p_audio As Boot.UI.SimpleTabPage
+    Friend WithEvents sort_date_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_size_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_obsc_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_path_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_type_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents sort_alph_audio As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_audio_action As System.Windows.Forms.Button
+    Friend WithEvents DataGridView2_Audio As System.Windows.Forms.DataGridView
+    Friend WithEvents audio_file_name As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents audio_type As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents audio_obscene As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents audio_path As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents audio_modified As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents audio_size As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents p_video As Boot.UI.SimpleTabPage
+    Friend WithEvents CheckBox_video_name As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_video_skin As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_video_page_count As System.Windows.Forms.Label
+    Friend WithEvents Button_video_previas As System.Windows.Forms.Button
+    Friend WithEvents Button_video_first As System.Windows.Forms.Button
+    Friend WithEvents Button_video_last As System.Windows.Forms.Button
+    Friend WithEvents Button_video_next As System.Windows.Forms.Button
+    Friend WithEvents Label_video_page_no As System.Windows.Forms.Label
+End Class
