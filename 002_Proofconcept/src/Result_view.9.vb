@@ -431,7 +431,7 @@ Partial Public Class Result_view
                         Exit For
                     End If
                 End If
-                Dim image As Image
+                Dim image As System.Drawing.Image
                 Try
                     ' If the grab fails, image stays Nothing and the thumbnail is still added with
                     ' the name and score from the row.
@@ -469,7 +469,7 @@ Partial Public Class Result_view
                         Exit For
                     End If
                 End If
-                Dim image As Image
+                Dim image As System.Drawing.Image
                 Try
                     image = JockerSoft.Media.FrameGrabber.GetFrameFromVideo(datagrid2.Rows(i).Cells(3).Value.ToString, 0.01)
 
