@@ -251,7 +251,7 @@ Partial Class Main
         '
         Me.selected_path.Location = New System.Drawing.Point(202, 246)
         Me.selected_path.Name = "selected_path"
-        Me.selected_path.ReadOnly = True
+        Me.selected_path.ReadOnly = False
         Me.selected_path.Size = New System.Drawing.Size(339, 20)
         Me.selected_path.TabIndex = 45
         '
