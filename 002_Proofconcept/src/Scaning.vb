@@ -319,7 +319,7 @@ Public Class Scaning
             If index < 0 Then
                 Dim site As New temporary.URL
                 site.url_name = host
-                site.user_name = owner(entry.LocalFile)
+                site.user_name = owner_of(entry.LocalFile)
                 site.keyWords = ""
                 site.files = New ArrayList
                 sites.Add(site)
@@ -348,11 +348,11 @@ Public Class Scaning
     End Sub
 
     ''' <summary>With fileType(8) the owner of the file where the system can tell it, else the user.</summary>
-    Private Function owner(ByVal file As String) As String
-        owner = temporary.username
+    Private Function owner_of(ByVal file As String) As String
+        owner_of = temporary.username
         If GlobarVar.config2.fileType(8) Then
             Try
-                owner = IO.File.GetAccessControl(file).GetOwner(GetType(NTAccount)).ToString
+                owner_of = IO.File.GetAccessControl(file).GetOwner(GetType(NTAccount)).ToString
             Catch ex As Exception
             End Try
         End If
