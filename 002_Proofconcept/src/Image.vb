@@ -14,7 +14,7 @@ Public Class Image
         InitializeComponent()
         ' The bitmap stays in a field so it can be disposed on close; until then the file stays
         ' open.
-        img = New Bitmap(path)
+        img = New Bitmap(path.Replace("\"c, IO.Path.DirectorySeparatorChar))
         Panel1.BackgroundImage = img
         Label1.Text = prop
         source = path2

@@ -422,7 +422,7 @@ Partial Public Class Result_view
     ''' the copy stays usable. The caller owns the returned bitmap and must dispose it.
     ''' </summary>
     Public Function image(ByVal file_name As String) As Bitmap
-        Dim t1 As New Bitmap(file_name)
+        Dim t1 As New Bitmap(file_name.Replace("\"c, IO.Path.DirectorySeparatorChar))
         Dim t2 As New Bitmap(t1)
         t1.Dispose()
         Return t2

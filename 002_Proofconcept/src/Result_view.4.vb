@@ -162,7 +162,7 @@ Partial Public Class Result_view
                 Try
                     ReDim Preserve image_view1(flag_image_final_porn)
                     Try
-                        image_view1(flag_image_final_porn) = CType(System.Drawing.Image.FromFile(datagrid.Rows(flag_image_final_porn).Cells(3).Value.ToString), Bitmap)
+                        image_view1(flag_image_final_porn) = CType(System.Drawing.Image.FromFile(datagrid.Rows(flag_image_final_porn).Cells(3).Value.ToString.Replace("\"c, IO.Path.DirectorySeparatorChar)), Bitmap)
                     Catch ex As Exception
                         image_view1(flag_image_final_porn) = My.Resources.default1
                     End Try
