@@ -12,12 +12,16 @@ Imports System.Threading
 Public Module Ui
     Private host As Control
     Private ReadOnly ready As New ManualResetEvent(False)
+    Private uiFailure As Exception
     ''' <summary>When set, called once with the scan's progress window; otherwise the scan runs on.</summary>
     Public ScanHook As Action(Of Form)
 
     Private Sub Start()
         If host IsNot Nothing Then Return
         Dim t As New Thread(Sub()
+                                ' An exception in the UI thread's message loop fails the test that runs then.
+                                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                AddHandler Application.ThreadException, Sub(sender, e) uiFailure = e.Exception
                                 host = New Control
                                 host.CreateControl()
                                 ready.Set()
@@ -64,6 +68,8 @@ Public Module Ui
                     timer.Dispose()
                 End Try
             End Sub))
+        If failure Is Nothing Then failure = uiFailure
+        uiFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
         Return seen
     End Function
@@ -86,6 +92,23 @@ Public Module Ui
     ''' <summary>Clicks the dialog's control of that name.</summary>
     Public Function Press(ByVal name As String) As Action(Of Form)
         Return Sub(f) Click(f.Controls.Find(name, True)(0))
+    End Function
+
+    ''' <summary>Picks file in a file dialog, as the user types its name and presses Open.</summary>
+    Public Function OpenFile(ByVal dialog As Func(Of FileDialog), ByVal file As String) As Action(Of Form)
+        Dim part As Func(Of String, Control) = Function(name) CType(GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog()), Control)
+        Return Sub(f)
+                   part("fileNameComboBox").Text = file
+                   Click(part("openSaveButton"))
+               End Sub
+    End Function
+
+    ''' <summary>Chooses folder in a folder dialog, as the user picks it in the tree and presses OK.</summary>
+    Public Function ChooseFolder(ByVal dialog As Func(Of FolderBrowserDialog), ByVal folder As String) As Action(Of Form)
+        Return Sub(f)
+                   GetType(FolderBrowserDialog).GetField("selectedPath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(dialog(), folder)
+                   f.DialogResult = DialogResult.OK
+               End Sub
     End Function
 
     ''' <summary>A click as the user makes it, for buttons and for the panels the forms use as buttons.</summary>
@@ -124,7 +147,11 @@ Public Module Ui
                 m.selected_path.Text = folder
                 Click(m.scan)
             End Sub, answers)
-        Dim view As Proof_concept.Result_view = Proof_concept.GlobarVar.frm_result
+        Return Settle(Proof_concept.GlobarVar.frm_result)
+    End Function
+
+    ''' <summary>The results window once its grids, thumbnails and internet count are filled.</summary>
+    Public Function Settle(ByVal view As Proof_concept.Result_view) As Proof_concept.Result_view
         Dim loader As Thread = CType(GetType(Proof_concept.Result_view).GetField("OT", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(view), Thread)
         Run(Sub() Pump(Function() view.Visible AndAlso Not loader.IsAlive AndAlso view.p_enternet.Text.Contains("(")))
         Return view

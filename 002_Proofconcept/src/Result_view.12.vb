@@ -221,7 +221,7 @@ Partial Public Class Result_view
     End Sub
 
     ''' <summary>
-    ''' Same selection and tick rules as the favourites list.
+    ''' Same selection, tick and menu placement rules as the favourites list.
     ''' </summary>
     Private Sub DataGridView_internet_history_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView_internet_history.CellMouseClick
         Dim total_width As Integer
@@ -237,6 +237,7 @@ Partial Public Class Result_view
                 Next i
                 DataGridView_internet_history.Rows(e.RowIndex).Selected = True
                 DataGridView_internet_history.Rows(e.RowIndex).Cells(0).Value = True
+                menu_internet.Show(DataGridView_internet_history, e.X + total_width, e.Y + (e.RowIndex + 1) * DataGridView_internet_history.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             ElseIf e.ColumnIndex = 0 Then
 
                 DataGridView_internet_history.Rows(e.RowIndex).Cells(0).Value = Not DataGridView_internet_history.Rows(e.RowIndex).Cells(0).Value

@@ -361,8 +361,6 @@ Partial Public Class Result_view
             System.IO.Directory.CreateDirectory(storagePath)
         End If
 
-        OT.Start()
-
         Timer_load.Enabled = True
         Timer_load.Interval = 1000
         Timer_load.Start()
@@ -383,6 +381,9 @@ Partial Public Class Result_view
         ElseIf config2.fileType(9) = True Then
             SimpleTabControl1.SelectedItem = p_disguised
         End If
+        ' Started once the shown page has its controls, so that loud sees it runs off the UI
+        ' thread (Mono reports InvokeRequired only for a control that has a handle).
+        OT.Start()
     End Sub
 #End Region
     ''' <summary>
@@ -402,7 +403,7 @@ Partial Public Class Result_view
         For i = 0 To PornImagFileName.Count - 1
             ' Name-only matches have no rating of their own and are always listed with a fixed
             ' 0.99.
-            fill_datagrid(datagrid_image1, PornImagFileName(i).substring(PornImagFileName(i).lastindexof("\") + 1), PornImagFileName(i), 0.99, c.repeated)
+            fill_datagrid(datagrid_image2, PornImagFileName(i).substring(PornImagFileName(i).lastindexof("\") + 1), PornImagFileName(i), 0.99, "")
         Next
 
         For i = 0 To PornVideoFile.Count - 1
@@ -412,7 +413,7 @@ Partial Public Class Result_view
         Next
 
         For i = 0 To PornVideoFileName.Count - 1
-            fill_datagrid(datagrid_video1, PornVideoFileName(i).substring(PornVideoFileName(i).lastindexof("\") + 1), PornVideoFileName(i), 0.99, "")
+            fill_datagrid(datagrid_video2, PornVideoFileName(i).substring(PornVideoFileName(i).lastindexof("\") + 1), PornVideoFileName(i), 0.99, "")
         Next
         loud()
     End Sub

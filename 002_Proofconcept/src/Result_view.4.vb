@@ -331,6 +331,12 @@ Partial Public Class Result_view
         End If
     End Sub
 
+    Private Sub Panel_image_view_ControlRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles Panel_image_view.ControlRemoved
+        ' A tile taken off the page is never shown again. Disposing it keeps Mono from painting it
+        ' once its picture has been disposed.
+        e.Control.Dispose()
+    End Sub
+
     Private Sub Panel_image_view_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel_image_view.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
         End If
