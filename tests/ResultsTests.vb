@@ -35,6 +35,15 @@ Public Class ResultsTests
         File.Delete(WinInet.UrlCache.IndexPath)
     End Sub
 
+    ''' <summary>Makes skin2.jpg up to skin{last}.jpg: the same picture as skin1.jpg, each with other bytes at its end.</summary>
+    Private Sub Pictures(ByVal last As Integer)
+        For i As Integer = 2 To last
+            Dim name As String = IO.Path.Combine(folder, "skin" & i & ".jpg")
+            File.Copy(IO.Path.Combine(folder, "skin1.jpg"), name)
+            File.AppendAllText(name, i.ToString)
+        Next
+    End Sub
+
     ''' <summary>The picture tiles of a view panel: five controls a tile after the count label.</summary>
     Private Shared Function Tiles(ByVal panel As Panel) As List(Of Panel)
         Return Enumerable.Range(0, (panel.Controls.Count - 1) \ 5).Select(Function(k) CType(panel.Controls(2 + 5 * k), Panel)).ToList()
@@ -78,10 +87,7 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub Images_page_when_there_are_more_than_a_page()
-        For i As Integer = 2 To 30
-            File.Copy(IO.Path.Combine(folder, "skin1.jpg"), IO.Path.Combine(folder, "skin" & i & ".jpg"))
-            File.AppendAllText(IO.Path.Combine(folder, "skin" & i & ".jpg"), i.ToString)
-        Next
+        Pictures(30)
         Results()
         Run(Sub()
                 Dim first As Integer = Tiles(view.Panel_image_view).Count
@@ -101,10 +107,7 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub A_click_marks_a_tile_and_select_all_and_none_mark_them_all()
-        For i As Integer = 2 To 3
-            File.Copy(IO.Path.Combine(folder, "skin1.jpg"), IO.Path.Combine(folder, "skin" & i & ".jpg"))
-            File.AppendAllText(IO.Path.Combine(folder, "skin" & i & ".jpg"), i.ToString)
-        Next
+        Pictures(3)
         Results()
         Run(Sub()
                 Dim panel As Panel = view.Panel_image_view
@@ -256,13 +259,33 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
+    Public Sub Internet_lists_show_the_first_20_results_only()
+        Dim sites As IEnumerable(Of String) = Enumerable.Range(1, 21).Select(Function(i) "http://www.sex" & i & ".test/")
+        History(sites.ToArray())
+        File.WriteAllLines(WinInet.UrlCache.IndexPath, sites.Select(Function(s) s & "a.htm" & vbTab & IO.Path.Combine(cache, "news.htm") & vbTab & "1" & vbTab & "2026-12-10 10:00:00").ToArray())
+        Results()
+        Run(Sub()
+                view.SimpleTabControl1.SelectedItem = view.p_enternet
+                For Each grid As DataGridView In {view.DataGridView_url, view.DataGridView_internet_history}
+                    Assert.Equal(21, grid.Rows.Count)
+                    Assert.Contains("www.sex20.test", CStr(grid.Rows(19).Cells(1).Value))
+                    Assert.Equal("The Free Scan is limited to displaying the first 20 results", grid.Rows(20).Cells(1).Value)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Internet_history_is_listed_and_its_entries_are_deleted_from_the_store()
         Results()
         Dim said As List(Of String) = Run(Sub()
                                               view.SimpleTabControl1.SelectedItem = view.p_enternet
                                               Dim grid As DataGridView = view.DataGridView_internet_history
                                               Assert.Equal("http://www.pornhub-example.test/video", grid.Rows.Cast(Of DataGridViewRow).Single().Cells(1).Value)
-                                              view.menu_internet_select.PerformClick()
+                                              ' A right click on a row ticks it and opens the menu beside it.
+                                              GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
+                                                  {New DataGridViewCellMouseEventArgs(1, 0, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))})
+                                              Assert.True(view.menu_internet.Visible)
+                                              view.menu_internet.Close()
                                               Assert.True(CBool(grid.Rows(0).Cells(0).Value))
                                               view.menu_internet_selectnon.PerformClick()
                                               Assert.False(CBool(grid.Rows(0).Cells(0).Value))

@@ -74,9 +74,7 @@ Public Class ScreensTests
 
     <Fact>
     Public Sub Purchase_removes_the_run_entry_and_closes_the_prompt()
-        Dim startup As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
-        startup.CreateSubKey("ccFullVersionAlert")
-        startup.SetValue("ccFullVersionAlert", "reminder.exe")
+        Dim startup As RegistryKey = RunEntry()
         Run(Sub()
                 Dim prompt As New FullVersion(1)
                 prompt.Show()

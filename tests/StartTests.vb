@@ -6,9 +6,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Reminder_removes_the_run_entry_when_it_loads()
-        Dim startup As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
-        startup.CreateSubKey("ccFullVersionAlert")
-        startup.SetValue("ccFullVersionAlert", "reminder.exe")
+        Dim startup As RegistryKey = RunEntry()
         Run(Sub()
                 Dim alert As New reminder.FullVersion2
                 alert.Show()

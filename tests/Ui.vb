@@ -140,6 +140,14 @@ Public Module Ui
         File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.System) & "\tul.dat")
     End Sub
 
+    ''' <summary>The startup entry the program adds for the reminder (a key and a value of one name), made by the test.</summary>
+    Public Function RunEntry() As Microsoft.Win32.RegistryKey
+        Dim startup As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        startup.CreateSubKey("ccFullVersionAlert")
+        startup.SetValue("ccFullVersionAlert", "reminder.exe")
+        Return startup
+    End Function
+
     ''' <summary>Scans folder through Main's Scan button; returns the results window once it has settled.</summary>
     Public Function Scan(ByVal folder As String, ByVal ParamArray answers() As Action(Of Form)) As Proof_concept.Result_view
         Run(Sub()
