@@ -16,7 +16,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Main_loads_the_safe_lists_and_the_word_lists()
+    Public Sub Main_loads_the_safe_lists_the_word_lists_and_the_drives()
         Dim folder As String = IO.Path.Combine(NewFolder(), "Porn Terminator")
         Directory.CreateDirectory(folder)
         Using words As FileStream = File.Create(IO.Path.Combine(folder, "urls.dat"))
@@ -34,6 +34,7 @@ Public Class StartTests
             Run(Sub()
                     Dim m As New Main
                     m.Show()
+                    Assert.True(Pump(Function() m.drives.Count > 0, 10))
                     m.Close()
                 End Sub)
             Assert.True(File.Exists(safe))
