@@ -9,7 +9,7 @@ Namespace JockerSoft.Media
 
         ''' <summary>The frame at position (a fraction of the length, 0.01 = 1 %) as a Bitmap.</summary>
         Public Shared Function GetFrameFromVideo(ByVal videoFile As String, ByVal position As Double) As Bitmap
-            Dim target As String = Path.GetTempFileName() & ".png"
+            Dim target As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
             Try
                 Ffmpeg.WriteFrame(videoFile, Ffmpeg.Duration(videoFile) * position, "", target)
                 Using still As New Bitmap(target)
