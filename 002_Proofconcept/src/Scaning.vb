@@ -78,7 +78,7 @@ Public Class Scaning
     Private Sub scan()
         For Each dir As String In GlobarVar.dris
             If stopped Then Exit For
-            walk(dir.TrimEnd("\"c))
+            walk(dir.TrimEnd("\"c), "*", AddressOf check_file)
         Next
         If Not stopped Then
             If GlobarVar.config2.fileType(11) Then scan_history()
@@ -90,18 +90,21 @@ Public Class Scaning
         Me.BeginInvoke(New MethodInvoker(AddressOf finish))
     End Sub
 
-    ''' <summary>Looks at every file of folder and its subfolders; a folder that cannot be read is skipped.</summary>
-    Private Sub walk(ByVal folder As String)
+    ''' <summary>
+    ''' Hands look every file of folder and its subfolders that fits pattern; a folder that cannot
+    ''' be read is skipped.
+    ''' </summary>
+    Private Sub walk(ByVal folder As String, ByVal pattern As String, ByVal look As Action(Of String, FileInfo))
         folder_now = folder
         Dim dir As New DirectoryInfo(folder & "\")
         Try
-            For Each info As FileInfo In dir.GetFiles()
+            For Each info As FileInfo In dir.GetFiles(pattern)
                 If stopped Then Exit Sub
-                check_file(folder & "\" & info.Name, info)
+                look(folder & "\" & info.Name, info)
             Next
             For Each subdir As DirectoryInfo In dir.GetDirectories()
                 If stopped Then Exit Sub
-                walk(folder & "\" & subdir.Name)
+                walk(folder & "\" & subdir.Name, pattern, look)
             Next
         Catch ex As Exception
         End Try
@@ -384,29 +387,20 @@ Public Class Scaning
     End Sub
 
     Private Sub scan_favorites()
-        If Directory.Exists(temporary.favorites) Then favorites_in(temporary.favorites)
+        If Directory.Exists(temporary.favorites) Then walk(temporary.favorites, "*.url", AddressOf check_favorite)
     End Sub
 
-    Private Sub favorites_in(ByVal folder As String)
-        Dim dir As New DirectoryInfo(folder & "\")
-        Try
-            For Each info As FileInfo In dir.GetFiles("*.url")
-                GlobarVar.urls_count += 1
-                Dim link As New FAV
-                link.name = folder & "\" & info.Name
-                link.url = ""
-                For Each line As String In File.ReadAllLines(link.name)
-                    If line.StartsWith("URL=", StringComparison.OrdinalIgnoreCase) Then link.url = line.Substring(4)
-                Next
-                link.user = temporary.username
-                link.content = words_in(link.url, info.Name & " " & link.url)
-                If link.content <> "" Then GlobarVar.Porn_favs.Add(link)
-            Next
-            For Each subdir As DirectoryInfo In dir.GetDirectories()
-                favorites_in(folder & "\" & subdir.Name)
-            Next
-        Catch ex As Exception
-        End Try
+    Private Sub check_favorite(ByVal path As String, ByVal info As FileInfo)
+        GlobarVar.urls_count += 1
+        Dim link As New FAV
+        link.name = path
+        link.url = ""
+        For Each line As String In File.ReadAllLines(path)
+            If line.StartsWith("URL=", StringComparison.OrdinalIgnoreCase) Then link.url = line.Substring(4)
+        Next
+        link.user = temporary.username
+        link.content = words_in(link.url, info.Name & " " & link.url)
+        If link.content <> "" Then GlobarVar.Porn_favs.Add(link)
     End Sub
 
     Private Sub scan_typed_urls()
