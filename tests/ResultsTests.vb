@@ -71,17 +71,15 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
-    Public Sub Images_show_as_thumbnails_by_skin_and_by_name()
+    Public Sub Images_found_by_skin_and_by_name_show_as_thumbnails()
         Results()
         Run(Sub()
-                Dim skin As List(Of Panel) = Tiles(view.Panel_image_view)
-                Assert.Equal(300, skin.Single().BackgroundImage.Width)
+                Dim shown As List(Of Panel) = Tiles(view.Panel_image_view)
+                Assert.Equal(2, shown.Count)
+                Assert.True(shown.All(Function(t) t.BackgroundImage.Width = 300))
                 Assert.Equal("High", Rating(view.Panel_image_view, 0))
+                Assert.Equal("hot babe.jpg", view.datagrid_image1.Rows(1).Cells(0).Value)
                 Assert.Equal("Page 1 of 1", view.Label_image_page_count.Text)
-                Click(view.CheckBox_image_name)
-                Assert.False(view.CheckBox_image_skin.Checked)
-                Assert.Equal("hot babe.jpg", view.datagrid_image2.Rows(0).Cells(0).Value)
-                Assert.Equal(300, Tiles(view.Panel_image_view).Single().BackgroundImage.Width)
             End Sub)
     End Sub
 
@@ -91,13 +89,13 @@ Public Class ResultsTests
         Results()
         Run(Sub()
                 Dim first As Integer = Tiles(view.Panel_image_view).Count
-                Assert.Equal(30, view.datagrid_image1.Rows.Count)
-                Assert.InRange(first, 1, 29)
+                Assert.Equal(31, view.datagrid_image1.Rows.Count)
+                Assert.InRange(first, 1, 30)
                 Assert.True(view.Button_image_next.Enabled)
                 Click(view.Button_image_next)
                 Assert.Equal("2", view.Label_image_page_no.Text)
                 Dim second As List(Of Panel) = Tiles(view.Panel_image_view)
-                Assert.Equal(Math.Min(first, 30 - first), second.Count)
+                Assert.Equal(Math.Min(first, 31 - first), second.Count)
                 Click(view.Button_image_first)
                 Assert.Equal(first, Tiles(view.Panel_image_view).Count)
                 ' The tiles of the page left are gone for good: their pictures are disposed.
@@ -127,7 +125,7 @@ Public Class ResultsTests
         Results()
         Dim width As Integer
         Dim said As List(Of String) = Run(Sub()
-                                              Click(Tiles(view.Panel_image_view)(0))
+                                              RightClick(Tiles(view.Panel_image_view)(0))
                                               view.menu_image_open.PerformClick()
                                           End Sub, Sub(f)
                                                        width = CType(f, Proof_concept.Image).Panel1.BackgroundImage.Width
@@ -143,7 +141,12 @@ Public Class ResultsTests
         Results()
         Dim target As String = NewFolder()
         Dim said As List(Of String) = Run(Sub()
-                                              Click(Tiles(view.Panel_image_view)(0))
+                                              Click(Tiles(view.Panel_image_view)(1))
+                                              ' A right click opens the menu and leaves the tile under the mouse alone checked.
+                                              RightClick(Tiles(view.Panel_image_view)(0))
+                                              Assert.True(view.menu_image.Visible)
+                                              Assert.True(Check(view.Panel_image_view, 0).Checked)
+                                              Assert.False(Check(view.Panel_image_view, 1).Checked)
                                               view.menu_image_copy.PerformClick()
                                           End Sub, ChooseFolder(Function() view.FolderBrowserDialog1, target), Answer(DialogResult.OK))
         Assert.Equal("Process completed Successfully.", said.Last())
@@ -153,8 +156,16 @@ Public Class ResultsTests
     <Fact>
     Public Sub Delete_removes_the_picture_its_copies_its_tile_and_its_row()
         Results()
+        ' The name match has no copies of its own: only its file goes.
+        Run(Sub()
+                RightClick(Tiles(view.Panel_image_view)(1))
+                view.menu_image_delete.PerformClick()
+            End Sub, Answer(DialogResult.Yes), Answer(DialogResult.OK))
+        Assert.False(File.Exists(IO.Path.Combine(folder, "hot babe.jpg")))
+        Assert.True(File.Exists(IO.Path.Combine(folder, "copy.jpg")))
+        Assert.Single(Tiles(view.Panel_image_view))
         Dim said As List(Of String) = Run(Sub()
-                                              Click(Tiles(view.Panel_image_view)(0))
+                                              RightClick(Tiles(view.Panel_image_view)(0))
                                               view.menu_image_delete.PerformClick()
                                           End Sub, Answer(DialogResult.Yes), Answer(DialogResult.OK))
         Assert.Equal({"Are you sure you want to delete the selected files?", "Deletion performed successfully."}, said)
@@ -171,18 +182,18 @@ Public Class ResultsTests
         Results()
         Dim picture As String = CStr(view.datagrid_image1.Rows(0).Cells(3).Value)
         Run(Sub()
-                Click(Tiles(view.Panel_image_view)(0))
+                RightClick(Tiles(view.Panel_image_view)(0))
                 view.menu_image_safe.PerformClick()
             End Sub, Answer(DialogResult.Yes))
         Assert.Contains(picture, GlobarVar.ImageSafelist.Cast(Of String))
         Assert.Equal("Safe List*", view.datagrid_image1.Rows(0).Cells(0).Value)
         Run(Sub()
-                Click(Tiles(view.Panel_image_view)(0))
+                RightClick(Tiles(view.Panel_image_view)(0))
                 view.menu_image_removesafe.PerformClick()
             End Sub, Answer(DialogResult.Yes))
         Assert.DoesNotContain(picture, GlobarVar.ImageSafelist.Cast(Of String))
         Run(Sub()
-                Click(Tiles(view.Panel_image_view)(0))
+                RightClick(Tiles(view.Panel_image_view)(0))
                 view.menu_image_safe.PerformClick()
             End Sub, Answer(DialogResult.Yes))
         CloseForm(view)
@@ -198,7 +209,7 @@ Public Class ResultsTests
     Public Sub Properties_tell_of_the_checked_picture()
         Results()
         Dim said As List(Of String) = Run(Sub()
-                                              Click(Tiles(view.Panel_image_view)(0))
+                                              RightClick(Tiles(view.Panel_image_view)(0))
                                               view.menu_image_properties.PerformClick()
                                           End Sub)
         Assert.Contains("Type                JPG", said.Single())
@@ -218,17 +229,22 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
-    Public Sub Videos_show_a_still_and_open_in_the_player()
+    Public Sub Videos_found_by_skin_and_by_name_show_a_still_and_open_in_the_player()
         Dim clip As String = IO.Path.Combine(folder, "skin clip.avi")
         Dim p As Process = Process.Start(New ProcessStartInfo("ffmpeg", "-v error -y -f lavfi -i color=c=0xDCAA8C:size=160x120:rate=10 -vf noise=alls=20:allf=t -t 2 """ & clip & """") With {.UseShellExecute = False})
         p.WaitForExit()
+        Video(IO.Path.Combine(folder, "porn_movie.mp4"))
         Results()
         Dim played As String = Nothing
         Run(Sub()
                 view.SimpleTabControl1.SelectedItem = view.p_video
-                Dim still As Panel = Tiles(view.Panel_video_view).Single()
-                Assert.Equal(160, still.BackgroundImage.Width)
-                Click(still)
+                Dim stills As List(Of Panel) = Tiles(view.Panel_video_view)
+                Assert.Equal(2, stills.Count)
+                Assert.True(stills.All(Function(t) t.BackgroundImage.Width = 160))
+                Click(stills(1))
+                RightClick(stills(0))
+                Assert.True(view.menu_video.Visible)
+                Assert.False(Check(view.Panel_video_view, 1).Checked)
                 view.menu_video_open.PerformClick()
             End Sub, Sub(f)
                          played = CType(f, Player).AxWindowsMediaPlayer1.URL
@@ -351,10 +367,11 @@ Public Class ResultsTests
             Assert.True(Pump(Function() File.Exists(asked) AndAlso File.ReadAllLines(asked).Length = 4, 10))
             ' Mono splits the arguments as a POSIX shell does, so the backslashes of the topics do not reach hh.exe.
             Dim topics As String() = File.ReadAllLines(asked).Select(Function(l) l.Substring(l.IndexOf("::") + 2)).OrderBy(Function(t) t).ToArray()
-            Assert.Equal(New String() {"Porn Terminator Help\Configuration Menus\Books\Multimedia Preferences\sbookh.htm",
-                          "Porn Terminator Help\What is Porn Terminator\Books\Image Results\sbookh.htm",
-                          "Porn Terminator Help\What is Porn Terminator\Books\Video Results\sbookh.htm",
-                          "Porn Terminator Help\What is Porn Terminator\Books\What is Porn Terminator\sbookh.htm"}.Select(Function(t) t.Replace("\", "")), topics)
+            Dim folders As String = Product()
+            Assert.Equal(New String() {folders & " Help\Configuration Menus\Books\Multimedia Preferences\sbookh.htm",
+                          folders & " Help\What is " & folders & "\Books\Image Results\sbookh.htm",
+                          folders & " Help\What is " & folders & "\Books\Video Results\sbookh.htm",
+                          folders & " Help\What is " & folders & "\Books\What is " & folders & "\sbookh.htm"}.Select(Function(t) t.Replace("\", "")), topics)
         Finally
             Environment.SetEnvironmentVariable("PATH", searched)
         End Try

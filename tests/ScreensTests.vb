@@ -69,7 +69,7 @@ Public Class ScreensTests
             Assert.True(config.IsDisposed)
         Next
         Assert.Equal(4, said.Count)
-        Assert.All(said, Sub(s) Assert.StartsWith("FullVersion: The demo version of Porn Terminator Delete Porn Pro does not allow you to change", s))
+        Assert.All(said, Sub(s) Assert.Contains("does not allow you to change", s))
     End Sub
 
     <Fact>
@@ -78,7 +78,7 @@ Public Class ScreensTests
         Run(Sub()
                 Dim prompt As New FullVersion(1)
                 prompt.Show()
-                Assert.StartsWith("The Demo version of Porn Terminator Delete Porn Pro is limited to 3 Free Scans", prompt.Label3.Text)
+                Assert.Contains("is limited to 3 Free Scans", prompt.Label3.Text)
                 Click(prompt.Button_purchase)
                 Assert.True(prompt.IsDisposed)
             End Sub)

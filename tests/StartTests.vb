@@ -17,14 +17,14 @@ Public Class StartTests
 
     <Fact>
     Public Sub Main_loads_the_safe_lists_the_word_lists_and_the_drives()
-        Dim folder As String = IO.Path.Combine(NewFolder(), "Porn Terminator")
+        Dim folder As String = IO.Path.Combine(NewFolder(), Product())
         Directory.CreateDirectory(folder)
         Using words As FileStream = File.Create(IO.Path.Combine(folder, "urls.dat"))
             Dim binary As New BinaryFormatter
             binary.Serialize(words, "siteone|sitetwo")
             binary.Serialize(words, GlobarVar.three & "|zebra")
         End Using
-        Dim safe As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Porn Terminator", "safe.dat")
+        Dim safe As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), Product(), "safe.dat")
         File.Delete(safe)
         Dim web As String = GlobarVar.web
         Dim three As String = GlobarVar.three

@@ -116,6 +116,14 @@ Public Module Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A right click as the mouse makes it: the right button goes down and comes up at (5, 5) on c.</summary>
+    Public Sub RightClick(ByVal c As Control)
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each mouseMessage As Integer In {&H204, &H205}
+            wndProc.Invoke(c, New Object() {Message.Create(c.Handle, mouseMessage, New IntPtr(If(mouseMessage = &H204, 2, 0)), New IntPtr(5 << 16 Or 5))})
+        Next
+    End Sub
+
     ''' <summary>Lets the UI thread work until done holds; False when it did not within the time.</summary>
     Public Function Pump(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 30) As Boolean
         Dim until As Date = Date.Now.AddSeconds(seconds)
@@ -132,6 +140,12 @@ Public Module Ui
         Dim m As Proof_concept.Main = Proof_concept.My.MyProject.Forms.Main
         If Not m.Visible Then m.Show()
         Return m
+    End Function
+
+    ''' <summary>The name of the program's folders, as Main gives its application data folder.</summary>
+    Public Function Product() As String
+        Run(Sub() MainForm())
+        Return Proof_concept.temporary.aplication_data.Substring(Proof_concept.temporary.aplication_data.LastIndexOf("\") + 1)
     End Function
 
     ''' <summary>Resets the trial's store, as only a test may: the registry count and the marker file.</summary>

@@ -403,7 +403,7 @@ Partial Public Class Result_view
         For i = 0 To PornImagFileName.Count - 1
             ' Name-only matches have no rating of their own and are always listed with a fixed
             ' 0.99.
-            fill_datagrid(datagrid_image2, PornImagFileName(i).substring(PornImagFileName(i).lastindexof("\") + 1), PornImagFileName(i), 0.99, "")
+            fill_datagrid(datagrid_image1, PornImagFileName(i).substring(PornImagFileName(i).lastindexof("\") + 1), PornImagFileName(i), 0.99, "")
         Next
 
         For i = 0 To PornVideoFile.Count - 1
@@ -413,7 +413,7 @@ Partial Public Class Result_view
         Next
 
         For i = 0 To PornVideoFileName.Count - 1
-            fill_datagrid(datagrid_video2, PornVideoFileName(i).substring(PornVideoFileName(i).lastindexof("\") + 1), PornVideoFileName(i), 0.99, "")
+            fill_datagrid(datagrid_video1, PornVideoFileName(i).substring(PornVideoFileName(i).lastindexof("\") + 1), PornVideoFileName(i), 0.99, "")
         Next
         loud()
     End Sub

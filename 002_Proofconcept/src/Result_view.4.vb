@@ -355,6 +355,7 @@ Partial Public Class Result_view
         pictur = New Label
         AddHandler panel0.Click, AddressOf image_click
         AddHandler panel0.DoubleClick, AddressOf image_doubleClick
+        AddHandler panel0.MouseClick, AddressOf image_rightClick
         AddHandler checks(index).CheckedChanged, AddressOf combo_check
         Dim d As add_image_delegate
         panels(index).Location = New Point(i - 2, j - 2)
@@ -423,6 +424,7 @@ Partial Public Class Result_view
         AddHandler panel0.Click, AddressOf image_click
         ' Double-click on a demo tile goes to its own handler.
         AddHandler panel0.DoubleClick, AddressOf image_doubleClick_demo
+        AddHandler panel0.MouseClick, AddressOf image_rightClick
         AddHandler checks(index).CheckedChanged, AddressOf combo_check
         Dim d As add_image_delegate
         panels(index).Location = New Point(i - 2, j - 2)
