@@ -381,8 +381,10 @@ Partial Public Class Result_view
         ElseIf config2.fileType(9) = True Then
             SimpleTabControl1.SelectedItem = p_disguised
         End If
-        ' Started once the shown page has its controls, so that loud sees it runs off the UI
-        ' thread (Mono reports InvokeRequired only for a control that has a handle).
+    End Sub
+    Private Sub Result_view_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Started once the form is shown: Mono reports InvokeRequired only for a control whose
+        ' handle is complete, and it can raise Load before the form's handle is.
         OT.Start()
     End Sub
 #End Region
