@@ -197,11 +197,7 @@ Public Class ResultsTests
                 view.menu_image_safe.PerformClick()
             End Sub, Answer(DialogResult.Yes))
         CloseForm(view)
-        Using saved As FileStream = File.OpenRead(temporary.aplication_data & "\safe.dat")
-            Dim binary As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-            binary.Deserialize(saved)
-            Assert.Contains(picture, CType(binary.Deserialize(saved), ArrayList).Cast(Of String))
-        End Using
+        Assert.Contains(picture, SavedSafeLists()(1).Cast(Of String))
         GlobarVar.ImageSafelist.Clear()
     End Sub
 
@@ -230,9 +226,7 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub Videos_found_by_skin_and_by_name_show_a_still_and_open_in_the_player()
-        Dim clip As String = IO.Path.Combine(folder, "skin clip.avi")
-        Dim p As Process = Process.Start(New ProcessStartInfo("ffmpeg", "-v error -y -f lavfi -i color=c=0xDCAA8C:size=160x120:rate=10 -vf noise=alls=20:allf=t -t 2 """ & clip & """") With {.UseShellExecute = False})
-        p.WaitForExit()
+        Video(IO.Path.Combine(folder, "skin clip.avi"), "color=c=0xDCAA8C:size=160x120:rate=10 -vf noise=alls=20:allf=t")
         Video(IO.Path.Combine(folder, "porn_movie.mp4"))
         Results()
         Dim played As String = Nothing

@@ -47,12 +47,9 @@ Public Class ScreensTests
                 Assert.True(MainForm().Visible)
             End Sub)
         Assert.Empty(GlobarVar.ImageSafelist)
-        Using saved As FileStream = File.OpenRead(temporary.aplication_data & "\safe.dat")
-            Dim binary As New BinaryFormatter
-            binary.Deserialize(saved)
-            Assert.Empty(CType(binary.Deserialize(saved), ArrayList))
-            Assert.Equal({"c:\kept.avi"}, CType(binary.Deserialize(saved), ArrayList).Cast(Of String))
-        End Using
+        Dim lists As List(Of ArrayList) = SavedSafeLists()
+        Assert.Empty(lists(1))
+        Assert.Equal({"c:\kept.avi"}, lists(2).Cast(Of String))
         GlobarVar.VideoSafelist.Clear()
     End Sub
 

@@ -206,11 +206,23 @@ Public Module Ui
     Public ReadOnly Skin As Color = Color.FromArgb(220, 170, 140)
     Public ReadOnly Grey As Color = Color.FromArgb(128, 128, 128)
 
-    ''' <summary>A two-second test-pattern video made by ffmpeg.</summary>
-    Public Sub Video(ByVal file As String)
-        Dim p As Process = Process.Start(New ProcessStartInfo("ffmpeg", "-v error -y -f lavfi -i testsrc=size=160x120:rate=10 -t 2 -pix_fmt yuv420p """ & file & """") With {.UseShellExecute = False})
+    ''' <summary>A two-second video made by ffmpeg from a lavfi source (a test pattern unless given).</summary>
+    Public Sub Video(ByVal file As String, Optional ByVal source As String = "testsrc=size=160x120:rate=10 -pix_fmt yuv420p")
+        Dim p As Process = Process.Start(New ProcessStartInfo("ffmpeg", "-v error -y -f lavfi -i " & source & " -t 2 """ & file & """") With {.UseShellExecute = False})
         p.WaitForExit()
     End Sub
+
+    ''' <summary>The five safe lists in the program's safe.dat: text, image, video, audio, disguised.</summary>
+    Public Function SavedSafeLists() As List(Of ArrayList)
+        Dim lists As New List(Of ArrayList)
+        Using saved As FileStream = File.OpenRead(Proof_concept.temporary.aplication_data & "\safe.dat")
+            Dim binary As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+            For list As Integer = 1 To 5
+                lists.Add(CType(binary.Deserialize(saved), ArrayList))
+            Next
+        End Using
+        Return lists
+    End Function
 
     ''' <summary>Writes the history stand-in's store: one line a site, tab-separated.</summary>
     Public Sub History(ByVal ParamArray sites() As String)
