@@ -98,12 +98,19 @@ Public Class ScanTests
 
     <Fact>
     Public Sub An_empty_or_missing_path_is_refused()
-        For Each folder As String In {"", IO.Path.Combine(NewFolder(), "gone")}
-            Dim said As List(Of String) = Run(Sub()
-                                                  MainForm().selected_path.Text = folder
-                                                  Click(MainForm().scan)
-                                              End Sub)
-            Assert.Equal({"URL entered does not exist. Please enter a new URL."}, said)
-        Next
+        ' The blanks that quotes leave around a path name no folder. Should a walk start, it is
+        ' stopped at once.
+        ScanHook = Sub(f) Click(f.Controls.Find("Button_stop", True)(0))
+        Try
+            For Each folder As String In {"", IO.Path.Combine(NewFolder(), "gone"), """" & IO.Path.Combine(NewFolder(), "gone") & """"}
+                Dim said As List(Of String) = Run(Sub()
+                                                      MainForm().selected_path.Text = folder
+                                                      Click(MainForm().scan)
+                                                  End Sub)
+                Assert.Equal({"URL entered does not exist. Please enter a new URL."}, said)
+            Next
+        Finally
+            ScanHook = Nothing
+        End Try
     End Sub
 End Class

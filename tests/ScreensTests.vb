@@ -4,17 +4,24 @@ Imports Proof_concept
 
 Public Class ScreensTests
 
-    <Fact>
-    Public Sub Load_results_opens_a_saved_results_file()
+    ''' <summary>A results file: the objects one after another, as Main reads them back.</summary>
+    Private Shared Function ResultsFile(ByVal objects As IEnumerable(Of Object)) As String
         Dim saved As String = IO.Path.Combine(NewFolder(), "results.dat")
-        Dim picture As New PornOpject.PornImage With {.fileName = "c:\gone\a.jpg", .rat = 0.5}
         Using stream As FileStream = File.Create(saved)
             Dim binary As New BinaryFormatter
-            For Each list As Object In New Object() {New ArrayList({picture}), New ArrayList({"c:\gone\babe.jpg"}), New ArrayList, New ArrayList, New ArrayList, New ArrayList, New ArrayList,
-                                                     New temporary.URL(0) {}, New temporary.Cookies(0) {}, New ArrayList, New ArrayList, 42, 7, "1:02:03", New Integer() {5, 0, 0, 0}}
+            For Each list As Object In objects
                 binary.Serialize(stream, list)
             Next
         End Using
+        Return saved
+    End Function
+
+    <Fact>
+    Public Sub Load_results_opens_a_saved_results_file()
+        Dim picture As New PornOpject.PornImage With {.fileName = "c:\gone\a.jpg", .rat = 0.5}
+        Dim lists As Object() = {New ArrayList({picture}), New ArrayList({"c:\gone\babe.jpg"}), New ArrayList, New ArrayList, New ArrayList, New ArrayList, New ArrayList,
+                                 New temporary.URL(0) {}, New temporary.Cookies(0) {}, New ArrayList, New ArrayList, 42, 7, "1:02:03", New Integer() {5, 0, 0, 0}}
+        Dim saved As String = ResultsFile(lists)
         Dim view As Result_view = Nothing
         Dim said As List(Of String) = Run(Sub()
                                               Click(MainForm().button_load_result)
@@ -27,6 +34,17 @@ Public Class ScreensTests
         Assert.StartsWith("5 Images scanned", view.Label_image.Text)
         Assert.EndsWith("(2 Detected)", view.p_image.Text)
         CloseForm(view)
+        ' A file that holds other kinds of objects, and one that ends early, are refused with the
+        ' reason, no results open, and the file is let go.
+        For Each refused As String In {ResultsFile(lists.Take(6).Concat({New ArrayList({New Hashtable})}).Concat(lists.Skip(7))), ResultsFile(lists.Take(3))}
+            said = Run(Sub()
+                           Click(MainForm().button_load_result)
+                           Assert.True(Proof_concept.My.MyProject.Forms.Main.Visible)
+                       End Sub, OpenFile(Function() MainForm().OpenFileDialog1, refused))
+            Assert.Equal(2, said.Count)
+            Assert.NotEqual("Load Results has been done.", said.Last())
+            File.Open(refused, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+        Next
     End Sub
 
     <Fact>

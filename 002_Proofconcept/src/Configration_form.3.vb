@@ -24,12 +24,12 @@ Partial Public Class Configration_form
     End Sub
 
     Private Sub Configration_form_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Any failure while opening or writing is swallowed, so closing this form always reaches
+        ' Any failure while opening or writing is shown, and closing this form still reaches
         ' Main.Show.
         Try
             Dim DefaultSafelist As String = temporary.aplication_data & "\safe.dat"
             Try
-                Dim originalfilestream As System.IO.FileStream = System.IO.File.Open(DefaultSafelist, System.IO.FileMode.OpenOrCreate)
+                Dim originalfilestream As System.IO.FileStream = System.IO.File.Open(DefaultSafelist, System.IO.FileMode.Create)
                 Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
                 ' The five lists go into one file back to back, in the order text, image, video,
                 ' audio, disguised. Whatever reads safe.dat must deserialize them in exactly this
@@ -41,6 +41,7 @@ Partial Public Class Configration_form
                 formatter.Serialize(originalfilestream, GlobarVar.DisguisedSafelist)
                 originalfilestream.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         Catch ex As Exception
         End Try

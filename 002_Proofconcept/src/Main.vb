@@ -41,6 +41,8 @@ Public Class Main
                 Dim s As String
                 For Each s In words
                     Dim split1 As String = s.Trim
+                    ' Quotes around a path leave blank parts, which would become the drive root.
+                    If split1 = "" Then Continue For
                     If Not split1.EndsWith("\") Then
                         split1 = split1 & "\"
                     End If
@@ -102,13 +104,16 @@ Public Class Main
             If IO.File.Exists(safe_address) Then
                 Dim imagefile As IO.FileStream
                 imagefile = IO.File.Open(safe_address, IO.FileMode.OpenOrCreate)
-                Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                GlobarVar.Saflist = CType(binary.Deserialize(imagefile), ArrayList)
-                GlobarVar.ImageSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                GlobarVar.VideoSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                GlobarVar.AudioSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                GlobarVar.DisguisedSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                imagefile.Close()
+                Try
+                    Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                    GlobarVar.Saflist = CType(binary.Deserialize(imagefile), ArrayList)
+                    GlobarVar.ImageSafelist = CType(binary.Deserialize(imagefile), ArrayList)
+                    GlobarVar.VideoSafelist = CType(binary.Deserialize(imagefile), ArrayList)
+                    GlobarVar.AudioSafelist = CType(binary.Deserialize(imagefile), ArrayList)
+                    GlobarVar.DisguisedSafelist = CType(binary.Deserialize(imagefile), ArrayList)
+                Finally
+                    imagefile.Close()
+                End Try
             Else
                 Try
                     Dim image_file As IO.FileStream
@@ -126,22 +131,25 @@ Public Class Main
                 End Try
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Try
             Dim address As String = temporary.exe_path + "\urls.dat"
             If IO.File.Exists(address) Then
                 Dim urlFile As IO.FileStream
                 urlFile = IO.File.Open(address, IO.FileMode.OpenOrCreate)
-                Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                GlobarVar.web = CStr(binary.Deserialize(urlFile))
-                GlobarVar.three = CStr(binary.Deserialize(urlFile))
-                urlFile.Close()
+                Try
+                    Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                    GlobarVar.web = CStr(binary.Deserialize(urlFile))
+                    GlobarVar.three = CStr(binary.Deserialize(urlFile))
+                Finally
+                    urlFile.Close()
+                End Try
             Else
 
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
         If pcount > 0 Then
@@ -322,11 +330,12 @@ Public Class Main
         OpenFileDialog1.Title = "OPen Results file..."
         OpenFileDialog1.Filter = "Result files (*.dat)|*.dat"
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim urlFile As IO.FileStream = Nothing
             Try
                 Dim address As String = OpenFileDialog1.FileName
-                Dim urlFile As IO.FileStream
                 urlFile = IO.File.Open(address, IO.FileMode.OpenOrCreate)
                 Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+                binary.Binder = New ResultsBinder
                 GlobarVar.PornImagFile.Clear()
                 GlobarVar.PornImagFileName.Clear()
                 GlobarVar.PornTextFile.Clear()
@@ -352,6 +361,10 @@ Public Class Main
                 urlFile.Close()
                 MsgBox("Load Results has been done.", MsgBoxStyle.OkOnly)
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                If urlFile IsNot Nothing Then urlFile.Close()
             End Try
             GlobarVar.config2 = GlobarVar.config
             frm.Show()
@@ -464,4 +477,14 @@ Public Class Main
     Private Sub Main_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Move
         Me.Refresh()
     End Sub
+
+    ''' <summary>Lets a results file bring back only the lists and records that a scan fills.</summary>
+    Private Class ResultsBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            Dim found As Type = Type.GetType(typeName & ", " & assemblyName)
+            If found Is GetType(ArrayList) OrElse (found IsNot Nothing AndAlso (found.IsPrimitive OrElse found.Assembly Is GetType(Main).Assembly)) Then Return found
+            Throw New System.Runtime.Serialization.SerializationException(typeName & " is not part of a results file.")
+        End Function
+    End Class
 End Class

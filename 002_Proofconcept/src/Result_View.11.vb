@@ -206,6 +206,7 @@ Partial Public Class Result_view
                     DataGridView_typed_urls.Rows.Add()
                     DataGridView_typed_urls.Rows(x).Cells(1).Value = var.GetValue(PornTypedUrls(x))
                 Next
+                var.Close()
             End If
         End If
 

@@ -132,6 +132,10 @@ Partial Public Class Result_view
             ' The search starts at the current page's first index but runs to the end of the
             ' array, not the end of the page.
             cheak_id = (cheak_id - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
+            If exsist_checks(check_array, cheak_id, check_array.Length - 1) = False Then
+                MessageBox.Show("Select an video to show its properties..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
             For i = cheak_id To check_array.Length - 1
                 If check_array(i) IsNot Nothing Then
                     If check_array(i).Checked = True Then
@@ -140,8 +144,8 @@ Partial Public Class Result_view
                     End If
                 End If
             Next i
-            ' If nothing is checked, cheak_id still holds the page's first index, so that row's
-            ' properties are shown. Any exception here is ignored without a message.
+            ' Nothing checked was turned away above, so cheak_id is the first checked slot. Any
+            ' exception here is ignored without a message.
             MessageBox.Show(properties(data_grid.Rows(cheak_id)) _
                           , "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
@@ -357,8 +361,9 @@ Partial Public Class Result_view
                 DataGridView2_Audio.ClearSelection()
                 DataGridView2_Audio.Rows(e.RowIndex).Selected = True
                 ' With one row selected, GetRowsHeight returns that row's height. The +1 leaves
-                ' room for the header, so row 2 with 22-pixel rows drops the menu 66 pixels down.
-                ContextMenuStrip1.Show(DataGridView2_Audio, e.X + wid, e.Y + (e.RowIndex + 1) * DataGridView2_Audio.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                ' room for the header, so row 2 with 22-pixel rows drops the menu 66 pixels down
+                ' when the list is not scrolled; rows scrolled out of view are taken off.
+                ContextMenuStrip1.Show(DataGridView2_Audio, e.X + wid - DataGridView2_Audio.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView2_Audio.FirstDisplayedScrollingRowIndex) * DataGridView2_Audio.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             End If
         End If
     End Sub

@@ -210,9 +210,10 @@ Partial Public Class Result_view
                 Next i
                 DataGridView_fav.Rows(e.RowIndex).Selected = True
                 DataGridView_fav.Rows(e.RowIndex).Cells(0).Value = True
-                ' With one row selected, its height times (row index + 1) moves the menu below
-                ' that row. For example, row 2 at height 22 adds 66 to e.Y.
-                menu_internet.Show(DataGridView_fav, e.X + total_width, e.Y + (e.RowIndex + 1) * DataGridView_fav.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                ' With one row selected, its height times (row index + 1), less the rows scrolled
+                ' out of view, moves the menu below that row. For example, row 2 at height 22 in
+                ' an unscrolled list adds 66 to e.Y.
+                menu_internet.Show(DataGridView_fav, e.X + total_width - DataGridView_fav.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView_fav.FirstDisplayedScrollingRowIndex) * DataGridView_fav.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             ElseIf e.ColumnIndex = 0 Then
 
                 DataGridView_fav.Rows(e.RowIndex).Cells(0).Value = Not DataGridView_fav.Rows(e.RowIndex).Cells(0).Value
@@ -237,7 +238,7 @@ Partial Public Class Result_view
                 Next i
                 DataGridView_internet_history.Rows(e.RowIndex).Selected = True
                 DataGridView_internet_history.Rows(e.RowIndex).Cells(0).Value = True
-                menu_internet.Show(DataGridView_internet_history, e.X + total_width, e.Y + (e.RowIndex + 1) * DataGridView_internet_history.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                menu_internet.Show(DataGridView_internet_history, e.X + total_width - DataGridView_internet_history.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView_internet_history.FirstDisplayedScrollingRowIndex) * DataGridView_internet_history.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             ElseIf e.ColumnIndex = 0 Then
 
                 DataGridView_internet_history.Rows(e.RowIndex).Cells(0).Value = Not DataGridView_internet_history.Rows(e.RowIndex).Cells(0).Value
@@ -270,7 +271,7 @@ Partial Public Class Result_view
                 Next i
                 DataGridView_typed_urls.Rows(e.RowIndex).Selected = True
                 DataGridView_typed_urls.Rows(e.RowIndex).Cells(0).Value = True
-                menu_internet.Show(DataGridView_typed_urls, e.X + total_width, e.Y + (e.RowIndex + 1) * DataGridView_typed_urls.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                menu_internet.Show(DataGridView_typed_urls, e.X + total_width - DataGridView_typed_urls.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView_typed_urls.FirstDisplayedScrollingRowIndex) * DataGridView_typed_urls.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             ElseIf e.ColumnIndex = 0 Then
 
                 DataGridView_typed_urls.Rows(e.RowIndex).Cells(0).Value = Not DataGridView_typed_urls.Rows(e.RowIndex).Cells(0).Value
@@ -403,7 +404,7 @@ Partial Public Class Result_view
                 Next i
                 DataGridView_url_info.Rows(e.RowIndex).Selected = True
                 DataGridView_url_info.Rows(e.RowIndex).Cells(0).Value = True
-                menu_internet.Show(DataGridView_url_info, e.X + total_width, e.Y + (e.RowIndex + 1) * DataGridView_url_info.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                menu_internet.Show(DataGridView_url_info, e.X + total_width - DataGridView_url_info.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView_url_info.FirstDisplayedScrollingRowIndex) * DataGridView_url_info.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             ElseIf e.ColumnIndex = 0 Then
 
                 DataGridView_url_info.Rows(e.RowIndex).Cells(0).Value = Not DataGridView_url_info.Rows(e.RowIndex).Cells(0).Value
@@ -428,7 +429,7 @@ Partial Public Class Result_view
                 Next i
                 DataGridView_cookie.Rows(e.RowIndex).Selected = True
                 DataGridView_cookie.Rows(e.RowIndex).Cells(0).Value = True
-                menu_internet.Show(DataGridView_cookie, e.X + total_width, e.Y + (e.RowIndex + 1) * DataGridView_cookie.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                menu_internet.Show(DataGridView_cookie, e.X + total_width - DataGridView_cookie.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView_cookie.FirstDisplayedScrollingRowIndex) * DataGridView_cookie.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             ElseIf e.ColumnIndex = 0 Then
 
                 DataGridView_cookie.Rows(e.RowIndex).Cells(0).Value = Not DataGridView_cookie.Rows(e.RowIndex).Cells(0).Value

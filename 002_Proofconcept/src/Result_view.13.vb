@@ -116,7 +116,7 @@ Partial Public Class Result_view
                             Exit For
                         End If
                     Next
-
+                    MsgBox("Deletion performed successfully.", , "Porn Terminator")
                 Catch ex As Exception
                     MsgBox(ex.Message)
 
@@ -124,7 +124,6 @@ Partial Public Class Result_view
                 ' The grid page is rebuilt after the Try, so it is redrawn even when the delete
                 ' threw.
                 fill_video_skin(datagrid_video1, no_of_video_pages_skin, Me.Label_video_page_no, Me.Panel_video_view, Me.checks_video1, Me.Label_video_page_count)
-                MsgBox("Deletion performed successfully.", , "Porn Terminator")
 
             ElseIf Me.del_type = "image" Then
                 Try
@@ -137,7 +136,7 @@ Partial Public Class Result_view
                     ' nothing is deleted.
                     Dim parts As String() = delete_path.Split(dot)
                     ' The Catch is outside the loop, so the first failing delete stops the
-                    ' remaining parts silently.
+                    ' remaining parts; its error goes on to the outer Catch, and the row stays.
                     Try
                         For k As Integer = 0 To parts.Length - 2
                             If File.Exists(parts(k)) Then
@@ -145,6 +144,7 @@ Partial Public Class Result_view
                             End If
                         Next
                     Catch ex As Exception
+                        Throw
                     End Try
                     For file_no As Integer = 0 To datagrid_image1.Rows.Count - 1
                         ' The grid row is matched on the first path only, trimmed, against column
@@ -154,12 +154,12 @@ Partial Public Class Result_view
                             Exit For
                         End If
                     Next
+                    MsgBox("Deletion performed successfully.", , "Porn Terminator")
                 Catch ex As Exception
                     MsgBox(ex.Message)
 
                 End Try
                 fill_image_skin(datagrid_image1, no_of_image_pages_skin, Me.Label_image_page_no, Me.Panel_image_view, Me.checks_image1, Me.Label_image_page_count)
-                MsgBox("Deletion performed successfully.", , "Porn Terminator")
             Else
                 Try
                     Panel_del_disguised.Visible = False
@@ -215,10 +215,10 @@ Partial Public Class Result_view
                 Next
                 DataGridView_disguised.ClearSelection()
                 DataGridView_disguised.Rows(e.RowIndex).Selected = True
-                ' The vertical offset is the selected row's height times (RowIndex + 1). This
-                ' treats every row above, and the header, as that same height. Example: row 3 at
-                ' 22 px gives e.Y + 88.
-                ContextMenuStrip1.Show(DataGridView_disguised, e.X + width, e.Y + (e.RowIndex + 1) * DataGridView_disguised.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                ' The vertical offset is the selected row's height times (RowIndex + 1), less the
+                ' rows scrolled out of view. This treats every row above, and the header, as that
+                ' same height. Example: row 3 at 22 px in an unscrolled list gives e.Y + 88.
+                ContextMenuStrip1.Show(DataGridView_disguised, e.X + width - DataGridView_disguised.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView_disguised.FirstDisplayedScrollingRowIndex) * DataGridView_disguised.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
 
             End If
         End If

@@ -307,10 +307,10 @@ Partial Public Class Result_view
             Dim filename1 As String = aplication_data + "\safe.dat"
 
 
-            ' Any failure to open or write the file is swallowed, so closing always goes on to
+            ' Any failure to open or write the file is shown, and closing still goes on to
             ' restore Main.
             Try
-                Dim stream As System.IO.FileStream = System.IO.File.Open(filename1, System.IO.FileMode.OpenOrCreate)
+                Dim stream As System.IO.FileStream = System.IO.File.Open(filename1, System.IO.FileMode.Create)
                 Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
                 ' BinaryFormatter writes the five lists one after another into a single
                 ' stream. Whatever reads safe.dat has to deserialize them in this same order.
@@ -321,7 +321,7 @@ Partial Public Class Result_view
                 formatter.Serialize(stream, DisguisedSafelist)
                 stream.Close()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         Catch ex As Exception

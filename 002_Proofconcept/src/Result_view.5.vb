@@ -55,8 +55,8 @@ Partial Public Class Result_view
                 DataGridView1.ClearSelection()
                 DataGridView1.Rows(e.RowIndex).Selected = True
                 ' The extra row treats the header as one row high; row 3 with 22-pixel rows puts
-                ' the menu at e.Y + 88.
-                ContextMenuStrip1.Show(DataGridView1, e.X + cellwidth, e.Y + (e.RowIndex + 1) * DataGridView1.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
+                ' the menu at e.Y + 88 when the list is not scrolled.
+                ContextMenuStrip1.Show(DataGridView1, e.X + cellwidth - DataGridView1.HorizontalScrollingOffset, e.Y + (e.RowIndex + 1 - DataGridView1.FirstDisplayedScrollingRowIndex) * DataGridView1.Rows.GetRowsHeight(DataGridViewElementStates.Selected))
             Else
                 ' A left click on the check column flips the stored value directly.
                 If e.ColumnIndex = 0 Then
@@ -80,6 +80,10 @@ Partial Public Class Result_view
             ' With nothing checked the current row is used; otherwise the last entry of
             ' SelectedRows is used.
             If (DataGridView1.SelectedRows.Count = 0) Then r = DataGridView1.CurrentRow Else r = DataGridView1.SelectedRows(DataGridView1.SelectedRows.Count - 1)
+            If r Is Nothing Then
+                MessageBox.Show("Select an item to open!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             If r.Cells(2).Value = "txt" Then
                 Dim read As New Text(r.Cells(5).Value.ToString + "\" + r.Cells(1).Value.ToString + "." + r.Cells(2).Value.ToString)
                 read.Show()
@@ -104,6 +108,10 @@ Partial Public Class Result_view
             ' Here column 0 is the full file name with its extension, column 1 is the detected
             ' type with a leading dot, and column 2 is the folder.
             If (DataGridView_disguised.SelectedRows.Count = 0) Then r = DataGridView_disguised.CurrentRow Else r = DataGridView_disguised.SelectedRows(0)
+            If r Is Nothing Then
+                MessageBox.Show("Select an item to open!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             If r.Index < DataGridView_disguised.Rows.Count Then
                 If r.Index > -1 Then
 
@@ -191,7 +199,7 @@ Partial Public Class Result_view
                                 k = k + 1
                             End If
                         Catch ex As Exception
-
+                            MsgBox(ex.Message)
                         End Try
                     Next
                     Panel_del_text.Visible = False
@@ -239,7 +247,7 @@ Partial Public Class Result_view
                             End If
 
                         Catch ex As Exception
-
+                            MsgBox(ex.Message)
                         End Try
                     Next
                     Panel_del_audio.Visible = False
@@ -287,8 +295,8 @@ Partial Public Class Result_view
                             End If
 
                         Catch ex As Exception
-                            ' Unlike the other two grids, a failed copy here is reported for each
-                            ' file before the summary.
+                            ' As in the other two grids, a failed copy is reported for each file
+                            ' before the summary.
                             MsgBox(ex.Message)
                         End Try
                     Next

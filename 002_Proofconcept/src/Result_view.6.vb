@@ -192,11 +192,16 @@ Partial Public Class Result_view
                 ' whose properties are shown.
                 DataGridView1.Rows(i).Selected = DataGridView1.Rows(i).Cells(0).Value
             Next
-            ' With nothing checked, the properties come from the row holding the current cell.
+            ' With nothing checked, the properties come from the row holding the current cell, if
+            ' there is one.
             If DataGridView1.SelectedRows.Count = 0 Then
                 rsw = DataGridView1.CurrentRow
             Else
                 rsw = DataGridView1.SelectedRows(0)
+            End If
+            If rsw Is Nothing Then
+                MessageBox.Show("Select an item to show its properties!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
             End If
             Dim filename, type, title2, title4, path1 As String
             Dim w, h, a, b As Integer
@@ -247,6 +252,10 @@ Partial Public Class Result_view
             Else
                 rsw = DataGridView2_Audio.SelectedRows(0)
             End If
+            If rsw Is Nothing Then
+                MessageBox.Show("Select an item to show its properties!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
             autit0 = (rsw.Cells(0).Value)
             autit1 = (rsw.Cells(3).Value)
             autit2 = (rsw.Cells(1).Value)
@@ -273,6 +282,10 @@ Partial Public Class Result_view
                 rsw = DataGridView_disguised.CurrentRow
             Else
                 rsw = DataGridView_disguised.SelectedRows(0)
+            End If
+            If rsw Is Nothing Then
+                MessageBox.Show("Select an item to show its properties!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
             End If
             ' rsw.Index points back to the same row in the grid, so these reads match reading rsw
             ' directly.

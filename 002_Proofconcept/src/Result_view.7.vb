@@ -296,7 +296,7 @@ Partial Public Class Result_view
 
         ' Each grid cell is 150 px wide, so a 620 px panel gives 4 columns. The panel must be at
         ' least 150 px wide, otherwise the column count is zero and the Mod below divides by zero.
-        Dim no_of_column As Integer = Math.Floor(Panel_video_view.Width / 150)
+        Dim no_of_column As Integer = Math.Floor(Panel_image_view.Width / 150)
 
         Dim vert, vertcnt1 As Integer
         vertcnt1 = 40
@@ -537,12 +537,13 @@ exit_loop2:
             Dim k As Integer
             k = Math.Floor(Panel_video_view.Controls.IndexOf(sender) / 5)
             k = k + ((CInt(Label_video_page_no.Text) - 1) * (no_of_pic_atline * no_of_pic_atcolumn))
-            ' Any error while opening the video is discarded and no player is shown.
+            ' An error while opening the video is shown in a message, and no player opens.
             Try
                 Dim player_video As Player
                 player_video = New Player(datagrid.Rows(k).Cells(3).Value, False)
                 player_video.ShowDialog()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Can not open the file...")
             End Try
         End If
     End Sub

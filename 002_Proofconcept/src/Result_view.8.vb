@@ -83,7 +83,9 @@ Partial Public Class Result_view
                                     Next
                                 End If
                             Catch ex As Exception
-
+                                ' A backup that cannot be deleted stops this slot: the outer
+                                ' Catch shows why, and the slot is not counted as deleted.
+                                Throw
                             End Try
                             ' Cell 3 holds the image path. It is overwritten with "0" only after a
                             ' successful delete, which marks the row for delete_mark_rows.
@@ -289,8 +291,11 @@ Partial Public Class Result_view
             End If
             last_no = (last_no - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
             ' The search runs to the end of the array, not just the current page. If nothing is
-            ' checked, current_no ends one past the array and the Catch below silently ends the
-            ' handler.
+            ' checked there, the user is asked to select an image.
+            If exsist_checks(checks, last_no, checks.Length - 1) = False Then
+                MessageBox.Show("Select an image to Open..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
             For current_no = last_no To checks.Length - 1
                 Dim reline As Integer = _
                 If(checks(current_no) IsNot Nothing AndAlso checks(current_no).Checked, 1, 0)
@@ -308,7 +313,7 @@ Partial Public Class Result_view
 
             image_form.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -386,12 +391,12 @@ Partial Public Class Result_view
                             End If
                         Else
                             ' Without the overwrite flag this throws if the file appears
-                            ' meanwhile; the empty Catch leaves it uncounted.
+                            ' meanwhile; the Catch shows why and leaves it uncounted.
                             File.Copy(fileToMove, targetfilePath)
                             successFiles += 1
                         End If
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
                 End If
             Next
@@ -480,7 +485,9 @@ Partial Public Class Result_view
                                     Next
                                 End If
                             Catch ex As Exception
-
+                                ' A backup that cannot be deleted stops this slot: the outer
+                                ' Catch shows why, and the slot is not counted as deleted.
+                                Throw
                             End Try
                             fileToMove = datagrid.Rows(i).Cells(3).Value.ToString
                             If File.Exists(fileToMove) = True Then
@@ -583,8 +590,12 @@ Partial Public Class Result_view
                 datagrid = datagrid_image2
             End If
             last_no = (last_no - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-            ' If nothing is checked, last_no keeps the page's first slot and that row's properties
-            ' are shown. An out-of-range row is swallowed by the Catch.
+            ' If nothing is checked from the page's first slot on, the user is asked to select an
+            ' image.
+            If exsist_checks(checks, last_no, checks.Length - 1) = False Then
+                MessageBox.Show("Select an image to show its properties..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
             For current_no = last_no To checks.Length - 1
                 Dim reline As Integer = _
                 If(checks(current_no) IsNot Nothing AndAlso checks(current_no).Checked, 1, 0)

@@ -431,7 +431,7 @@ Partial Public Class Result_view
                         Exit For
                     End If
                 End If
-                Dim image As System.Drawing.Image
+                Dim image As System.Drawing.Image = Nothing
                 Try
                     ' If the grab fails, image stays Nothing and the thumbnail is still added with
                     ' the name and score from the row.
@@ -469,7 +469,7 @@ Partial Public Class Result_view
                         Exit For
                     End If
                 End If
-                Dim image As System.Drawing.Image
+                Dim image As System.Drawing.Image = Nothing
                 Try
                     image = JockerSoft.Media.FrameGrabber.GetFrameFromVideo(datagrid2.Rows(i).Cells(3).Value.ToString, 0.01)
 
@@ -539,7 +539,7 @@ Partial Public Class Result_view
         Dim grid As DataGridView
         Dim from As Integer = 0
         Dim too As Integer = CType(Label_video_page_no.Text, Integer)
-        ' Any failure while picking or opening the video is swallowed with no message.
+        ' Any failure while picking or opening the video is shown in a message.
         Try
 
             If CheckBox_video_skin.Checked Then
@@ -550,9 +550,13 @@ Partial Public Class Result_view
                 grid = datagrid_video2
             End If
             ' Too becomes the index of the first slot on the current page, and the search then
-            ' runs on to the end of the array. If nothing is checked from there on, too keeps the
-            ' page start and that row is opened.
+            ' runs on to the end of the array. If nothing is checked from there on, the user is
+            ' asked to select a video.
             too = (too - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
+            If exsist_checks(checks, too, checks.Length - 1) = False Then
+                MessageBox.Show("Select an video to Open..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
             For k As Integer = too To checks.Length - 1
                 If checks(k) IsNot Nothing AndAlso checks(k).Checked Then
                     too = k
@@ -563,7 +567,7 @@ Partial Public Class Result_view
             Dim frm As New Player(grid.Rows(too).Cells(3).Value.ToString, False)
             frm.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -628,7 +632,7 @@ Partial Public Class Result_view
                             copied = copied + 1
                         End If
                     Catch ex As Exception
-
+                        MsgBox(ex.Message)
                     End Try
 
                 End If

@@ -145,36 +145,23 @@ Partial Public Class Result_view
             Next
 
 
-            If DataGridView_fav.SelectedRows.Count > 0 Then
+            If DataGridView_cookie.SelectedRows.Count > 0 Then
                 Select Case MessageBox.Show("Are you sure you want to delete the selected files?", "Message", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                     Case Windows.Forms.DialogResult.Cancel
-                        DataGridView_fav.ClearSelection()
+                        DataGridView_cookie.ClearSelection()
                         Exit Sub
                     Case Windows.Forms.DialogResult.Yes
 
-                        For Each r As DataGridViewRow In DataGridView_fav.SelectedRows
+                        For Each r As DataGridViewRow In DataGridView_cookie.SelectedRows
                             c += 1
                             Try
-                                Dim foo As String
-                                Dim n As New FAV()
-                                For jj As Integer = 0 To GlobarVar.Porn_favs.Count - 1
-                                    n = GlobarVar.Porn_favs.Item(jj)
-                                    ' The favourite is matched on the text after the last
-                                    ' backslash of n.name and on its URL. For example,
-                                    ' "C:\Fav\News.url" compares "News.url" with column 1. A name
-                                    ' without a backslash gives LastIndexOf -1, so the whole name
-                                    ' is compared.
-                                    If n.name.Substring(n.name.LastIndexOf("\") + 1) = DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)).Cells(1).Value _
-                                        And n.url = DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)).Cells(2).Value Then
-                                        foo = n.name
-                                        Exit For
-                                    End If
-                                Next
-                                ' If no favourite matched, foo is Nothing. File.Exists then
-                                ' returns False, so nothing is deleted and d does not grow.
+                                ' The cookie file is its folder (column 5) and its file name
+                                ' (column 3), as the cookie list's double click opens it.
+                                Dim foo As String = r.Cells(5).Value + "\" + r.Cells(3).Value
+                                ' A cookie file that is already gone is not counted in d.
                                 If File.Exists(foo) Then
                                     File.Delete(foo)
-                                    DataGridView_fav.Rows.Remove(DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)))
+                                    DataGridView_cookie.Rows.Remove(r)
                                     d += 1
                                 End If
                             Catch ex As Exception
@@ -281,6 +268,7 @@ Partial Public Class Result_view
                             Catch ex As Exception
                             End Try
                         Next
+                        If rom IsNot Nothing Then rom.Close()
                         If c = d Then ' tot delete
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                         Else

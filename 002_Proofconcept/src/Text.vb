@@ -16,8 +16,9 @@ Public Class Text
 
     Private Sub Text_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = fileName
+        Dim txtreader As StreamReader = Nothing
         Try
-            Dim txtreader As New StreamReader(fileName)
+            txtreader = New StreamReader(fileName)
             RichTextBox1.Text = txtreader.ReadToEnd
             mach = regex.Match(" " + RichTextBox1.Text)
             While mach.Success
@@ -31,7 +32,9 @@ Public Class Text
             txtreader.Close()
             txtreader.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Can not open the file...")
+        Finally
+            If txtreader IsNot Nothing Then txtreader.Close()
         End Try
     End Sub
 End Class

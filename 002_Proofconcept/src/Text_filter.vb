@@ -65,7 +65,8 @@ Public Class Text_filter
             Return porn_sample(stream)
         Catch ex As Exception
         End Try
-        Return False
+        ' A file that cannot be read gives no sample.
+        Return ""
     End Function
 
     Public Function txtfile(ByVal txt As String) As String
