@@ -1,6 +1,6 @@
 Public Class FullVersion2
 
-    Private Sub test()
+    Private Sub startDemoApp()
         Dim demoApp As String = "C:\Users\jdoe\Porn Terminator\New Demo With download image\New Cleaner Demo V1.01\Proof_concept\bin\Debug\test.exe"
 
         Dim p As System.Diagnostics.Process = Nothing
@@ -33,7 +33,7 @@ Public Class FullVersion2
 
     End Sub
 
-    Private Sub FullVersion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FullVersion2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Hide first so the form does not flash on screen, because Load closes it before it is
         ' ever shown.
         Me.Visible = False
@@ -53,7 +53,7 @@ Public Class FullVersion2
 
     Private Sub Button_purchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_purchase.Click
 
-        test()
+        startDemoApp()
 
     End Sub
 
@@ -79,10 +79,10 @@ Public Class FullVersion2
         Button_purchase.BackgroundImage = My.Resources.purchase
     End Sub
 
-    Private Sub Button_cancel_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_remindMe.MouseHover
+    Private Sub Button_remindMe_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_remindMe.MouseHover
         Button_remindMe.BackgroundImage = My.Resources.remindeme_hover
     End Sub
-    Private Sub Button_cancel_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_remindMe.MouseLeave
+    Private Sub Button_remindMe_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_remindMe.MouseLeave
         Button_remindMe.BackgroundImage = My.Resources.remindeme
     End Sub
     Private Sub Button_remindMe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_remindMe.Click
