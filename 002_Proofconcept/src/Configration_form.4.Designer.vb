@@ -1,4 +1,0 @@
-Partial Class Configration_form
-    Inherits System.Windows.Forms.Form
-
-End Class
