@@ -54,8 +54,8 @@ Public Class Main
             End If
             If exist Then
                 GlobarVar.config2 = GlobarVar.config
-                Dim frmdf As New Scaning()
-                frmdf.ShowDialog()
+                Dim scan_form As New Scaning()
+                scan_form.ShowDialog()
             Else
                 MsgBox("URL entered does not exist. Please enter a new URL.", MsgBoxStyle.OkOnly)
             End If
@@ -85,11 +85,11 @@ Public Class Main
         GlobarVar.TextFileExt.Add(".rtf")
         GlobarVar.TextFileExt.Add(".htm")
         GlobarVar.TextFileExt.Add(".html")
-        Dim prl() As Process = Process.GetProcesses
+        Dim processes() As Process = Process.GetProcesses
         Dim pcount As Integer = 0
-        For i As Integer = 0 To prl.Length - 1
+        For i As Integer = 0 To processes.Length - 1
             Try
-                If prl(i).MainWindowHandle <> IntPtr.Zero And prl(i).ProcessName <> "explorer" And Not String.Equals(prl(i).ProcessName.ToString().Trim(), appname, StringComparison.InvariantCultureIgnoreCase) Then
+                If processes(i).MainWindowHandle <> IntPtr.Zero And processes(i).ProcessName <> "explorer" And Not String.Equals(processes(i).ProcessName.Trim(), appname, StringComparison.InvariantCultureIgnoreCase) Then
                     pcount = pcount + 1
                 End If
             Catch ex As Exception
@@ -97,35 +97,35 @@ Public Class Main
             End Try
         Next
 
-        spicale_folder()
+        special_folders()
         Try
 
             Dim safe_address As String = temporary.aplication_data + "\safe.dat"
             If IO.File.Exists(safe_address) Then
-                Dim imagefile As IO.FileStream
-                imagefile = IO.File.Open(safe_address, IO.FileMode.OpenOrCreate)
+                Dim safe_file As IO.FileStream
+                safe_file = IO.File.Open(safe_address, IO.FileMode.OpenOrCreate)
                 Try
                     Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
-                    GlobarVar.Saflist = CType(binary.Deserialize(imagefile), ArrayList)
-                    GlobarVar.ImageSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                    GlobarVar.VideoSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                    GlobarVar.AudioSafelist = CType(binary.Deserialize(imagefile), ArrayList)
-                    GlobarVar.DisguisedSafelist = CType(binary.Deserialize(imagefile), ArrayList)
+                    GlobarVar.Saflist = CType(binary.Deserialize(safe_file), ArrayList)
+                    GlobarVar.ImageSafelist = CType(binary.Deserialize(safe_file), ArrayList)
+                    GlobarVar.VideoSafelist = CType(binary.Deserialize(safe_file), ArrayList)
+                    GlobarVar.AudioSafelist = CType(binary.Deserialize(safe_file), ArrayList)
+                    GlobarVar.DisguisedSafelist = CType(binary.Deserialize(safe_file), ArrayList)
                 Finally
-                    imagefile.Close()
+                    safe_file.Close()
                 End Try
             Else
                 Try
-                    Dim image_file As IO.FileStream
-                    image_file = IO.File.Open(safe_address, IO.FileMode.OpenOrCreate)
+                    Dim safe_file As IO.FileStream
+                    safe_file = IO.File.Open(safe_address, IO.FileMode.OpenOrCreate)
                     Dim binary As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
-                    binary.Serialize(image_file, GlobarVar.Saflist)
-                    binary.Serialize(image_file, GlobarVar.ImageSafelist)
-                    binary.Serialize(image_file, GlobarVar.VideoSafelist)
-                    binary.Serialize(image_file, GlobarVar.AudioSafelist)
-                    binary.Serialize(image_file, GlobarVar.DisguisedSafelist)
-                    image_file.Close()
+                    binary.Serialize(safe_file, GlobarVar.Saflist)
+                    binary.Serialize(safe_file, GlobarVar.ImageSafelist)
+                    binary.Serialize(safe_file, GlobarVar.VideoSafelist)
+                    binary.Serialize(safe_file, GlobarVar.AudioSafelist)
+                    binary.Serialize(safe_file, GlobarVar.DisguisedSafelist)
+                    safe_file.Close()
                 Catch ex As Exception
 
                 End Try
@@ -154,10 +154,10 @@ Public Class Main
 
         If pcount > 0 Then
             If System.Windows.Forms.MessageBox.Show("Porn Terminator Delete Porn Pro has detected " + pcount.ToString + " other application(s) running." + System.Environment.NewLine + "It is strongly recommended to close other applications while running Porn Terminator Delete Porn Pro." + System.Environment.NewLine & "Do you wish to close other running applications now?", "Continue?", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = System.Windows.Forms.DialogResult.Yes Then
-                For i As Integer = 0 To prl.Length - 1
+                For i As Integer = 0 To processes.Length - 1
                     Try
-                        If prl(i).MainWindowHandle <> IntPtr.Zero And prl(i).ProcessName <> "explorer" And Not String.Equals(prl(i).ProcessName.ToString().Trim(), appname, StringComparison.InvariantCultureIgnoreCase) Then
-                            prl(i).Kill()
+                        If processes(i).MainWindowHandle <> IntPtr.Zero And processes(i).ProcessName <> "explorer" And Not String.Equals(processes(i).ProcessName.Trim(), appname, StringComparison.InvariantCultureIgnoreCase) Then
+                            processes(i).Kill()
                         End If
                     Catch ex As Exception
                         'Process has already exited. 
@@ -238,7 +238,7 @@ Public Class Main
         End If
     End Sub
 
-    Public Sub spicale_folder()
+    Public Sub special_folders()
 
         Try
             temporary.temporary_folder = System.Environment.GetFolderPath(Environment.SpecialFolder.InternetCache)

@@ -9,9 +9,9 @@ Partial Public Class Result_view
         ' Only the page of the tab that is shown can take focus, so this picks the grid to act on.
         ' The checks run text, audio, disguised, and only the first match runs.
         If p_text.CanFocus = True Then
-            Dim ss As Integer = 0
-            Dim ssd As String
-            Dim sc As Integer = 0
+            Dim deleted As Integer = 0
+            Dim file_path As String
+            Dim attempted As Integer = 0
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' In the text grid the checkbox in column 0 decides what is selected, so unchecked
                 ' rows are deselected here even if the user clicked them.
@@ -25,37 +25,37 @@ Partial Public Class Result_view
                         Panel_del_text.Visible = True
                         Label_del_text.Text = "Deleting..."
                         For Each r As DataGridViewRow In DataGridView1.SelectedRows
-                            sc += 1
+                            attempted += 1
                             Try
                                 ' The path is built from column 5 (folder), column 1 (name) and
                                 ' column 2 (extension), for example "C:\docs" + "\" + "a" + "." +
                                 ' "txt" gives "C:\docs\a.txt".
-                                ssd = DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)).Cells(5).Value + "\" + DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)).Cells(1).Value + "." + DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)).Cells(2).Value
-                                If File.Exists(ssd) Then
+                                file_path = DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)).Cells(5).Value + "\" + DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)).Cells(1).Value + "." + DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)).Cells(2).Value
+                                If File.Exists(file_path) Then
                                     ' Resetting the attributes to Normal first lets File.Delete
                                     ' remove read-only files, which it would otherwise refuse.
-                                    File.SetAttributes(ssd, FileAttribute.Normal)
-                                    File.Delete(ssd)
+                                    File.SetAttributes(file_path, FileAttribute.Normal)
+                                    File.Delete(file_path)
                                     ' A row is removed only after its file was deleted, so rows
                                     ' that stay in the grid are files that were missing or failed.
                                     DataGridView1.Rows.Remove(DataGridView1.Rows(DataGridView1.Rows.IndexOf(r)))
-                                    ss += 1
+                                    deleted += 1
                                 End If
                             Catch ex As Exception
                                 ' An exception is shown and the loop goes on with the next row.
-                                ' That row counts in sc but not in ss.
+                                ' That row counts in attempted but not in deleted.
                                 MsgBox(ex.Message)
                             End Try
                         Next
                         Panel_del_text.Visible = False
-                        ' sc counts every attempted row and ss counts only deleted files. For
+                        ' attempted counts every attempted row and deleted counts only deleted files. For
                         ' example, 5 selected with 3 deleted shows "3 file is deleted from 5
                         ' files".
-                        If sc = ss Then
+                        If attempted = deleted Then
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
 
                         Else
-                            MessageBox.Show(ss.ToString + " file is deleted from " + sc.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            MessageBox.Show(deleted.ToString + " file is deleted from " + attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         End If
                     ' Cancel drops the selection. No leaves it as it is and deletes nothing.
                     Case DialogResult.Cancel
@@ -65,9 +65,9 @@ Partial Public Class Result_view
                 Dim t = MessageBox.Show("Select an item to delete!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         ElseIf p_audio.CanFocus = True Then
-            Dim ss As Integer = 0
-            Dim ssd As String
-            Dim sc As Integer = 0
+            Dim deleted As Integer = 0
+            Dim file_path As String
+            Dim attempted As Integer = 0
             If DataGridView2_Audio.SelectedRows.Count > 0 Then
                 Dim o = MessageBox.Show("Are you sure you want to delete the selected files?", "Message", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Select Case o
@@ -76,27 +76,27 @@ Partial Public Class Result_view
                         Panel_del_audio.Visible = True
                         Label_del_audio.Text = "Deleting..."
                         For Each r As DataGridViewRow In DataGridView2_Audio.SelectedRows
-                            sc += 1
+                            attempted += 1
                             Try
                                 ' Audio rows keep the folder in column 3, the name in column 0 and
                                 ' the extension in column 1.
-                                ssd = DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)).Cells(3).Value + "\" + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)).Cells(0).Value + "." + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)).Cells(1).Value
-                                If File.Exists(ssd) Then
-                                    File.SetAttributes(ssd, FileAttribute.Normal)
-                                    File.Delete(ssd)
+                                file_path = DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)).Cells(3).Value + "\" + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)).Cells(0).Value + "." + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)).Cells(1).Value
+                                If File.Exists(file_path) Then
+                                    File.SetAttributes(file_path, FileAttribute.Normal)
+                                    File.Delete(file_path)
                                     DataGridView2_Audio.Rows.Remove(DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(r)))
-                                    ss += 1
+                                    deleted += 1
                                 End If
                             Catch ex As Exception
                                 MsgBox(ex.Message)
                             End Try
                         Next
                         Panel_del_audio.Visible = False
-                        If sc = ss Then
+                        If attempted = deleted Then
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
 
                         Else
-                            MessageBox.Show(ss.ToString + " file is deleted from " + sc.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            MessageBox.Show(deleted.ToString + " file is deleted from " + attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         End If
                     Case DialogResult.Cancel
                         DataGridView2_Audio.ClearSelection()
@@ -105,9 +105,9 @@ Partial Public Class Result_view
                 Dim t = MessageBox.Show("Select an item to delete!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         ElseIf p_disguised.CanFocus = True Then
-            Dim ss As Integer = 0
-            Dim ssd As String
-            Dim sc As Integer = 0
+            Dim deleted As Integer = 0
+            Dim file_path As String
+            Dim attempted As Integer = 0
             If DataGridView_disguised.SelectedRows.Count > 0 Then
                 Dim o = MessageBox.Show("Are you sure you want to delete the selected files?", "Message", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
 
@@ -117,16 +117,16 @@ Partial Public Class Result_view
                         Panel_del_disguised.Visible = True
                         Label_del_disguised.Text = "Deleting..."
                         For Each r As DataGridViewRow In DataGridView_disguised.SelectedRows
-                            sc += 1
+                            attempted += 1
                             Try
                                 ' Disguised rows keep the full file name with its extension in
                                 ' column 0, so no dot or extension is added here.
-                                ssd = r.Cells(2).Value + "\" + r.Cells(0).Value
-                                If File.Exists(ssd) Then
-                                    File.SetAttributes(ssd, FileAttribute.Normal)
-                                    File.Delete(ssd)
+                                file_path = r.Cells(2).Value + "\" + r.Cells(0).Value
+                                If File.Exists(file_path) Then
+                                    File.SetAttributes(file_path, FileAttribute.Normal)
+                                    File.Delete(file_path)
                                     DataGridView_disguised.Rows.Remove(DataGridView_disguised.Rows(DataGridView_disguised.Rows.IndexOf(r)))
-                                    ss += 1
+                                    deleted += 1
                                 End If
                             Catch ex As Exception
                                 MsgBox(ex.Message)
@@ -134,11 +134,11 @@ Partial Public Class Result_view
 
                         Next
                         Panel_del_disguised.Visible = False
-                        If sc = ss Then
+                        If attempted = deleted Then
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
 
                         Else
-                            MessageBox.Show(ss.ToString + " file is deleted from " + sc.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            MessageBox.Show(deleted.ToString + " file is deleted from " + attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         End If
 
                     Case DialogResult.Cancel
@@ -186,7 +186,7 @@ Partial Public Class Result_view
     '------------------------------------- Properties ---------------------------------------------------
     Private Sub menu_properties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_properties.Click
         If p_text.CanFocus = True Then
-            Dim rsw As DataGridViewRow
+            Dim row As DataGridViewRow
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' The selection is synced from column 0 so that the first checked row is the one
                 ' whose properties are shown.
@@ -195,11 +195,11 @@ Partial Public Class Result_view
             ' With nothing checked, the properties come from the row holding the current cell, if
             ' there is one.
             If DataGridView1.SelectedRows.Count = 0 Then
-                rsw = DataGridView1.CurrentRow
+                row = DataGridView1.CurrentRow
             Else
-                rsw = DataGridView1.SelectedRows(0)
+                row = DataGridView1.SelectedRows(0)
             End If
-            If rsw Is Nothing Then
+            If row Is Nothing Then
                 MessageBox.Show("Select an item to show its properties!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -207,9 +207,9 @@ Partial Public Class Result_view
             Dim w, h, a, b As Integer
             Dim obsceneenity As Single
             Dim fileobscencity As PornOpject.Porn
-            filename = (rsw.Cells(1).Value)
-            title2 = (rsw.Cells(5).Value)
-            title4 = (rsw.Cells(2).Value)
+            filename = (row.Cells(1).Value)
+            title2 = (row.Cells(5).Value)
+            title4 = (row.Cells(2).Value)
             Dim extend As String = title4
             ' Only these five extensions get a type name. Any other extension leaves type unset.
             Select Case extend
@@ -238,30 +238,30 @@ Partial Public Class Result_view
             ' Size and Modified come from grid columns 7 and 6 filled at scan time, while Created
             ' and Accessed are read from disk now.
             MessageBox.Show(" File Name         " + filename + Environment.NewLine + " Path                 " + title2 + Environment.NewLine + Environment.NewLine + " Type                " + type + Environment.NewLine + _
-                            " Size                 " + rsw.Cells(7).Value.ToString + " Byte" + Environment.NewLine + Environment.NewLine + _
-                            " Created           " + File.GetCreationTime(path1).ToString + Environment.NewLine + " Modefied         " + rsw.Cells(6).Value + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(path1).ToString + Environment.NewLine, "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            " Size                 " + row.Cells(7).Value.ToString + " Byte" + Environment.NewLine + Environment.NewLine + _
+                            " Created           " + File.GetCreationTime(path1).ToString + Environment.NewLine + " Modefied         " + row.Cells(6).Value + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(path1).ToString + Environment.NewLine, "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         ElseIf p_audio.CanFocus = True Then
-            Dim rsw As DataGridViewRow
-            Dim autit0, autit1, autit2, type, path As String
+            Dim row As DataGridViewRow
+            Dim item_name, folder, extension, type, path As String
             Dim fileobscencity As PornOpject.Porn
             Dim i As Integer
             Dim obsceneenity As String
             If DataGridView2_Audio.SelectedRows.Count = 0 Then
-                rsw = DataGridView2_Audio.CurrentRow
+                row = DataGridView2_Audio.CurrentRow
             Else
-                rsw = DataGridView2_Audio.SelectedRows(0)
+                row = DataGridView2_Audio.SelectedRows(0)
             End If
-            If rsw Is Nothing Then
+            If row Is Nothing Then
                 MessageBox.Show("Select an item to show its properties!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            autit0 = (rsw.Cells(0).Value)
-            autit1 = (rsw.Cells(3).Value)
-            autit2 = (rsw.Cells(1).Value)
+            item_name = (row.Cells(0).Value)
+            folder = (row.Cells(3).Value)
+            extension = (row.Cells(1).Value)
             ' The type shown is the extension in upper case, for example "mp3" becomes "MP3".
-            type = autit2.ToUpper
-            path = autit1 + "\" + autit0 + "." + autit2
+            type = extension.ToUpper
+            path = folder + "\" + item_name + "." + extension
             fileobscencity = New PornOpject.Porn
 
             ' The audio rating is the obscene field of the last PornAudioFileName entry whose
@@ -273,32 +273,32 @@ Partial Public Class Result_view
                 End If
             Next
             ' Audio size and modified time come from columns 5 and 4.
-            MessageBox.Show(" File Name         " + autit0 + Environment.NewLine + " Path                 " + autit1 + Environment.NewLine + Environment.NewLine + " Type                " + type + Environment.NewLine + " Size                 " + _
-                            rsw.Cells(5).Value.ToString + " Byte" + Environment.NewLine + Environment.NewLine + " Created           " + File.GetCreationTime(path).ToString + Environment.NewLine + " Modefied         " + rsw.Cells(4).Value + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(path).ToString + Environment.NewLine + Environment.NewLine + " Obscencity       " + obsceneenity, "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(" File Name         " + item_name + Environment.NewLine + " Path                 " + folder + Environment.NewLine + Environment.NewLine + " Type                " + type + Environment.NewLine + " Size                 " + _
+                            row.Cells(5).Value.ToString + " Byte" + Environment.NewLine + Environment.NewLine + " Created           " + File.GetCreationTime(path).ToString + Environment.NewLine + " Modefied         " + row.Cells(4).Value + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(path).ToString + Environment.NewLine + Environment.NewLine + " Obscencity       " + obsceneenity, "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ElseIf p_disguised.CanFocus = True Then
-            Dim autit0, autit1, autit2, type, path2 As String
-            Dim rsw As DataGridViewRow
+            Dim item_name, folder, extension, type, path2 As String
+            Dim row As DataGridViewRow
             If DataGridView_disguised.SelectedRows.Count = 0 Then
-                rsw = DataGridView_disguised.CurrentRow
+                row = DataGridView_disguised.CurrentRow
             Else
-                rsw = DataGridView_disguised.SelectedRows(0)
+                row = DataGridView_disguised.SelectedRows(0)
             End If
-            If rsw Is Nothing Then
+            If row Is Nothing Then
                 MessageBox.Show("Select an item to show its properties!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            ' rsw.Index points back to the same row in the grid, so these reads match reading rsw
+            ' row.Index points back to the same row in the grid, so these reads match reading row
             ' directly.
-            autit0 = (DataGridView_disguised.Rows(rsw.Index).Cells(0).Value)
-            autit1 = (DataGridView_disguised.Rows(rsw.Index).Cells(2).Value)
-            autit2 = (DataGridView_disguised.Rows(rsw.Index).Cells(1).Value)
-            type = autit2.ToUpper
+            item_name = (DataGridView_disguised.Rows(row.Index).Cells(0).Value)
+            folder = (DataGridView_disguised.Rows(row.Index).Cells(2).Value)
+            extension = (DataGridView_disguised.Rows(row.Index).Cells(1).Value)
+            type = extension.ToUpper
             ' The disguised name already carries its extension, so the path is the folder plus
             ' that name.
-            path2 = autit1 + "\" + autit0
+            path2 = folder + "\" + item_name
             ' Disguised size and modified time come from columns 4 and 3.
-            MessageBox.Show(" File Name         " + autit0 + Environment.NewLine + " Path                 " + autit1 + Environment.NewLine + Environment.NewLine + " Type                " + type + Environment.NewLine + " Size                 " + _
-                            DataGridView_disguised.Rows(rsw.Index).Cells(4).Value.ToString + " Byte" + Environment.NewLine + Environment.NewLine + " Created           " + File.GetCreationTime(path2).ToString + Environment.NewLine + " Modefied         " + DataGridView_disguised.Rows(rsw.Index).Cells(3).Value + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(path2).ToString + Environment.NewLine, "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(" File Name         " + item_name + Environment.NewLine + " Path                 " + folder + Environment.NewLine + Environment.NewLine + " Type                " + type + Environment.NewLine + " Size                 " + _
+                            DataGridView_disguised.Rows(row.Index).Cells(4).Value.ToString + " Byte" + Environment.NewLine + Environment.NewLine + " Created           " + File.GetCreationTime(path2).ToString + Environment.NewLine + " Modefied         " + DataGridView_disguised.Rows(row.Index).Cells(3).Value + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(path2).ToString + Environment.NewLine, "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
     End Sub
@@ -317,11 +317,11 @@ Partial Public Class Result_view
                     For Each r As DataGridViewRow In DataGridView1.SelectedRows
                         ' A row that throws is skipped without any message and is not marked.
                         Try
-                            Dim tit As String
+                            Dim safe_path As String
                             ' The entry uses the same folder\name.extension layout as the delete
                             ' path for this grid.
-                            tit = r.Cells(5).Value + "\" + r.Cells(1).Value + "." + r.Cells(2).Value
-                            Saflist.Add(tit)
+                            safe_path = r.Cells(5).Value + "\" + r.Cells(1).Value + "." + r.Cells(2).Value
+                            Saflist.Add(safe_path)
                             ' Column 3 of the text grid is overwritten with the safe-list marker,
                             ' and the row stays in the grid.
                             r.Cells(3).Value = " *Safe List"
@@ -338,11 +338,11 @@ Partial Public Class Result_view
                 If o = Windows.Forms.DialogResult.Yes Then
                     For Each r As DataGridViewRow In DataGridView2_Audio.SelectedRows
                         Try
-                            Dim tit As String
+                            Dim safe_path As String
                             ' The audio entry is built as folder (column 3) \ name (column 0) .
                             ' extension (column 1).
-                            tit = r.Cells(3).Value + "\" + r.Cells(0).Value + "." + r.Cells(1).Value
-                            AudioSafelist.Add(tit)
+                            safe_path = r.Cells(3).Value + "\" + r.Cells(0).Value + "." + r.Cells(1).Value
+                            AudioSafelist.Add(safe_path)
                             ' In the audio grid the marker goes into column 2.
                             r.Cells(2).Value = " *Safe List"
                         Catch ex As Exception
@@ -358,11 +358,11 @@ Partial Public Class Result_view
                 If o = Windows.Forms.DialogResult.Yes Then
                     For Each r As DataGridViewRow In DataGridView_disguised.SelectedRows
                         Try
-                            Dim tit As String
+                            Dim safe_path As String
                             ' The disguised entry is the folder plus the full file name, with no
                             ' dot added.
-                            tit = r.Cells(2).Value + "\" + r.Cells(0).Value
-                            DisguisedSafelist.Add(tit)
+                            safe_path = r.Cells(2).Value + "\" + r.Cells(0).Value
+                            DisguisedSafelist.Add(safe_path)
                             ' In the disguised grid the marker goes into column 3, the modified
                             ' column that the properties view reads.
                             r.Cells(3).Value = " *Safe List"

@@ -116,23 +116,23 @@ Partial Public Class Result_view
                 If r.Index > -1 Then
 
                     Try
-                        Dim kk As Boolean
+                        Dim is_image As Boolean
 
                         ' Only these four types, matched exactly in lower case, open in the Image
                         ' form; every other type, including an empty one, goes to the Player form.
                         Select Case r.Cells(1).Value
                             Case ".jpg"
-                                kk = True
+                                is_image = True
                             Case ".gif"
-                                kk = True
+                                is_image = True
                             Case ".png"
-                                kk = True
+                                is_image = True
                             Case ".bmp"
-                                kk = True
+                                is_image = True
                             Case Else
-                                kk = False
+                                is_image = False
                         End Select
-                        If kk Then
+                        If is_image Then
 
                             Dim img As New Image(r.Cells(2).Value + "\" + r.Cells(0).Value, r.Cells(2).Value + "\" + r.Cells(0).Value, Environment.NewLine + " File Name         " + r.Cells(0).Value + Environment.NewLine + " Path                 " + r.Cells(2).Value + Environment.NewLine + Environment.NewLine + " Type                " + r.Cells(1).Value + Environment.NewLine + Environment.NewLine + " Created           " + File.GetCreationTime(r.Cells(2).Value + "\" + r.Cells(0).Value).ToString + Environment.NewLine + " Modefied         " + File.GetLastWriteTime(r.Cells(2).Value + "\" + r.Cells(0).Value).ToString + Environment.NewLine + " Accessed         " + File.GetLastAccessTime(r.Cells(2).Value + "\" + r.Cells(0).Value).ToString + Environment.NewLine + Environment.NewLine, True)
 
@@ -175,27 +175,27 @@ Partial Public Class Result_view
                     For Each row As DataGridViewRow In DataGridView1.SelectedRows
                         n = n + 1
                         Try
-                            Dim cop As String = DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(5).Value + "\" + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(1).Value + "." + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(2).Value
-                            Dim too As String = FolderBrowserDialog1.SelectedPath + "\" + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(1).Value + "." + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(2).Value
-                            ' gg is the file name part of the target, shown in the overwrite
+                            Dim source As String = DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(5).Value + "\" + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(1).Value + "." + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(2).Value
+                            Dim target As String = FolderBrowserDialog1.SelectedPath + "\" + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(1).Value + "." + DataGridView1.Rows(DataGridView1.Rows.IndexOf(row)).Cells(2).Value
+                            ' target_name is the file name part of the target, shown in the overwrite
                             ' prompt.
-                            Dim gg As String = too.Substring(too.LastIndexOf("\") + 1)
-                            If File.Exists(too) Then
-                                If (MessageBox.Show("This folder already contains a file named '" + gg + "'." + Environment.NewLine + "Would you like to replace the existing file with the new one?", "Confirm File Replace", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
+                            Dim target_name As String = target.Substring(target.LastIndexOf("\") + 1)
+                            If File.Exists(target) Then
+                                If (MessageBox.Show("This folder already contains a file named '" + target_name + "'." + Environment.NewLine + "Would you like to replace the existing file with the new one?", "Confirm File Replace", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
                                     Try
                                         ' Clearing all attributes first lets the overwriting copy
                                         ' replace a read-only target; if clearing fails, the error
                                         ' is ignored and Copy raises its own.
-                                        IO.File.SetAttributes(too, CType(0, IO.FileAttributes))
+                                        IO.File.SetAttributes(target, CType(0, IO.FileAttributes))
                                     Catch ex As Exception
 
                                     End Try
 
-                                    IO.File.Copy(cop, too, True)
+                                    IO.File.Copy(source, target, True)
                                     k = k + 1
                                 End If
                             Else
-                                IO.File.Copy(cop, too)
+                                IO.File.Copy(source, target)
                                 k = k + 1
                             End If
                         Catch ex As Exception
@@ -227,22 +227,22 @@ Partial Public Class Result_view
                     For Each row As DataGridViewRow In DataGridView2_Audio.SelectedRows
                         n = n + 1
                         Try
-                            Dim cop As String = DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(3).Value + "\" + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(0).Value + "." + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(1).Value
-                            Dim too As String = FolderBrowserDialog1.SelectedPath + "\" + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(0).Value + "." + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(1).Value
-                            Dim gg As String = too.Substring(too.LastIndexOf("\") + 1)
-                            If File.Exists(too) Then
-                                If (MessageBox.Show("This folder already contains a file named '" + gg + "'." + Environment.NewLine + "Would you like to replace the existing file with the new one?", "Confirm File Replace", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
+                            Dim source As String = DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(3).Value + "\" + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(0).Value + "." + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(1).Value
+                            Dim target As String = FolderBrowserDialog1.SelectedPath + "\" + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(0).Value + "." + DataGridView2_Audio.Rows(DataGridView2_Audio.Rows.IndexOf(row)).Cells(1).Value
+                            Dim target_name As String = target.Substring(target.LastIndexOf("\") + 1)
+                            If File.Exists(target) Then
+                                If (MessageBox.Show("This folder already contains a file named '" + target_name + "'." + Environment.NewLine + "Would you like to replace the existing file with the new one?", "Confirm File Replace", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
                                     Try
-                                        IO.File.SetAttributes(too, CType(0, IO.FileAttributes))
+                                        IO.File.SetAttributes(target, CType(0, IO.FileAttributes))
                                     Catch ex As Exception
 
                                     End Try
 
-                                    IO.File.Copy(cop, too, True)
+                                    IO.File.Copy(source, target, True)
                                     k = k + 1
                                 End If
                             Else
-                                IO.File.Copy(cop, too)
+                                IO.File.Copy(source, target)
                                 k = k + 1
                             End If
 
@@ -275,22 +275,22 @@ Partial Public Class Result_view
                         Try
                             ' The disguised grid's name already carries its extension, so no dot
                             ' is added.
-                            Dim cop As String = r.Cells(2).Value + "\" + r.Cells(0).Value
-                            Dim too As String = FolderBrowserDialog1.SelectedPath + "\" + r.Cells(0).Value
-                            Dim gg As String = too.Substring(too.LastIndexOf("\") + 1)
-                            If File.Exists(too) Then
-                                If (MessageBox.Show("This folder already contains a file named '" + gg + "'." + Environment.NewLine + "Would you like to replace the existing file with the new one?", "Confirm File Replace", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
+                            Dim source As String = r.Cells(2).Value + "\" + r.Cells(0).Value
+                            Dim target As String = FolderBrowserDialog1.SelectedPath + "\" + r.Cells(0).Value
+                            Dim target_name As String = target.Substring(target.LastIndexOf("\") + 1)
+                            If File.Exists(target) Then
+                                If (MessageBox.Show("This folder already contains a file named '" + target_name + "'." + Environment.NewLine + "Would you like to replace the existing file with the new one?", "Confirm File Replace", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes) Then
                                     Try
-                                        IO.File.SetAttributes(too, CType(0, IO.FileAttributes))
+                                        IO.File.SetAttributes(target, CType(0, IO.FileAttributes))
                                     Catch ex As Exception
 
                                     End Try
 
-                                    IO.File.Copy(cop, too, True)
+                                    IO.File.Copy(source, target, True)
                                     k = k + 1
                                 End If
                             Else
-                                IO.File.Copy(cop, too)
+                                IO.File.Copy(source, target)
                                 k = k + 1
                             End If
 

@@ -7,7 +7,7 @@ Partial Public Class Result_view
     ''' Same deletion as menu_image_delete_Click, callable from outside the menu. Counters:
     ''' SucessedFiles counts checked slots attempted, exceptionFiles counts files actually deleted.
     ''' </summary>
-    Public Sub fortest()
+    Public Sub confirm_delete_images()
         ' In VB a String compared with = Nothing is also true for "", so a blank page label (no
         ' results shown) exits here.
         If Label_image_page_no.Text = Nothing Then
@@ -158,13 +158,13 @@ Partial Public Class Result_view
 
     ''' <summary>
     ''' Deletes checked files on the current page with no confirmation and no empty-selection
-    ''' message; callers must confirm first. Counters match fortest.
+    ''' message; callers must confirm first. Counters match confirm_delete_images.
     ''' </summary>
     Public Sub delete_images()
         If Label_image_page_no.Text = Nothing Then
             Exit Sub
         End If
-        ' Page range as in fortest: page p covers slots (p-1)*per_page up to p*per_page, clamped
+        ' Page range as in confirm_delete_images: page p covers slots (p-1)*per_page up to p*per_page, clamped
         ' to the array length.
         Dim current_no As Integer = CInt(Label_image_page_no.Text)
         current_no = (current_no - 1) * (no_of_pic_atline * no_of_pic_atcolumn)

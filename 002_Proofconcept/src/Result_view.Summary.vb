@@ -390,7 +390,7 @@ Partial Public Class Result_view
 #End Region
     ''' <summary>
     ''' Fills the image and video grids from both content matches and name-only matches, then
-    ''' calls loud.
+    ''' calls load_thumbnails.
     ''' </summary>
     Public Sub datagrid()
         Dim i As Integer = 0
@@ -417,7 +417,7 @@ Partial Public Class Result_view
         For i = 0 To PornVideoFileName.Count - 1
             fill_datagrid(datagrid_video1, PornVideoFileName(i).substring(PornVideoFileName(i).lastindexof("\") + 1), PornVideoFileName(i), 0.99, "")
         Next
-        loud()
+        load_thumbnails()
     End Sub
     ''' <summary>
     ''' Loads a copy of the image file. A Bitmap built from a file name keeps that file locked

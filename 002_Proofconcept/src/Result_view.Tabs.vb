@@ -16,7 +16,7 @@ Partial Public Class Result_view
 
     Public Delegate Sub add_image_delegate(ByVal panel As System.Windows.Forms.Panel, ByVal i As Integer, ByVal j As Integer, ByVal w As Integer, ByVal h As Integer, ByVal img As System.Drawing.Bitmap, ByVal name As String, ByVal col As System.Drawing.Color, ByVal rat As Single, ByVal index As Integer, ByRef checks() As System.Windows.Forms.CheckBox, ByRef panels() As System.Windows.Forms.Panel)
     Public Delegate Sub add_label_delegate(ByVal p As System.Windows.Forms.Panel, ByVal location As System.Drawing.Point, ByVal txt As String, ByVal w As Integer, ByVal h As Integer)
-    Public Delegate Sub delegate_loud()
+    Public Delegate Sub delegate_load_thumbnails()
 #End Region
 
 #Region "Videos"

@@ -7,11 +7,11 @@ Partial Public Class Result_view
     Inherits System.Windows.Forms.Form
 #Region "Document Form Controls"
     'the following functoin is modified to with treading 
-    Public Sub loud()
+    Public Sub load_thumbnails()
         ' This can be called from a worker thread, so the call is run again on the UI thread
         ' before any control is touched.
         If Button_image_previas.InvokeRequired = True Then
-            Dim d As New delegate_loud(AddressOf loud)
+            Dim d As New delegate_load_thumbnails(AddressOf load_thumbnails)
             Me.Invoke(d, New Object() {})
         Else
             ' Each tile takes 145 px across and 165 px down. Example: a 600 px wide panel holds

@@ -165,7 +165,7 @@ Public Class Scaning
             Catch ex As Exception
             End Try
         End If
-        If filter.chick_name(info.Name) Then GlobarVar.PornImagFileName.Add(path)
+        If filter.check_name(info.Name) Then GlobarVar.PornImagFileName.Add(path)
     End Sub
 
     ''' <summary>Lists a flagged picture, or adds it to the repeated copies of an equal one.</summary>
@@ -212,13 +212,13 @@ Public Class Scaning
             Catch ex As Exception
             End Try
         End If
-        If filter.chick_name(info.Name) Then GlobarVar.PornVideoFileName.Add(path)
+        If filter.check_name(info.Name) Then GlobarVar.PornVideoFileName.Add(path)
     End Sub
 
     Private Sub scan_audio(ByVal path As String, ByVal info As FileInfo)
         GlobarVar.AudioFileCount += 1
         GlobarVar.counts(2) += 1
-        If filter.chick_name(info.Name) Then
+        If filter.check_name(info.Name) Then
             Dim p As New PornOpject.Porn
             p.fileName = path
             p.obscene = "Name"
@@ -233,8 +233,8 @@ Public Class Scaning
         GlobarVar.counts(3) += 1
         Dim by_name As String = ""
         Dim by_content As String = ""
-        If config.fileType(14) AndAlso filter.chick_name(info.Name) Then by_name = filter.porn_sample(info.Name)
-        If config.fileType(13) Then by_content = filter.Token(path)
+        If config.fileType(14) AndAlso filter.check_name(info.Name) Then by_name = filter.porn_sample(info.Name)
+        If config.fileType(13) Then by_content = filter.file_sample(path)
         If by_name = "" AndAlso by_content = "" Then Exit Sub
         Dim p As New PornOpject.Porn
         p.fileName = path
@@ -336,7 +336,7 @@ Public Class Scaning
             cached.visit = CByte(Math.Min(entry.HitCount, 255))
             sites(index).files.Add(cached)
             If Array.IndexOf(New String() {".htm", ".html", ".txt"}, cached.type.ToLower) >= 0 AndAlso File.Exists(entry.LocalFile) Then
-                Dim words As String = filter.Token(entry.LocalFile)
+                Dim words As String = filter.file_sample(entry.LocalFile)
                 If words <> "" Then
                     Dim site As temporary.URL = sites(index)
                     site.keyWords = (site.keyWords & " " & words).Trim

@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Public Class Text
     Dim fileName As String
     ''' <summary>
-    ''' Same pattern as regex_chick_name in Text_filter.
+    ''' Same pattern as regex_check_name in Text_filter.
     ''' </summary>
     Dim regex As New Regex(GlobarVar.three, RegexOptions.Multiline Or RegexOptions.IgnoreCase)
     Dim mach As Match

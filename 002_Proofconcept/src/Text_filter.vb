@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 Public Class Text_filter
-    Dim regex_chick_name As New Regex(GlobarVar.three, RegexOptions.Multiline Or RegexOptions.IgnoreCase)
+    Dim regex_check_name As New Regex(GlobarVar.three, RegexOptions.Multiline Or RegexOptions.IgnoreCase)
     Dim regex_hight As New Regex(GlobarVar.three, RegexOptions.Multiline Or RegexOptions.IgnoreCase)
     Dim regex_web As New Regex(GlobarVar.web, RegexOptions.Multiline Or RegexOptions.IgnoreCase)
     Dim regex_allwords As New Regex("\w+", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
@@ -15,13 +15,13 @@ Public Class Text_filter
 
     End Sub
 
-    Public Function chick_name(ByVal name As String) As Boolean
-        Return regex_chick_name.IsMatch(" " + name + " ")
+    Public Function check_name(ByVal name As String) As Boolean
+        Return regex_check_name.IsMatch(" " + name + " ")
     End Function
 
     Public Function porn_sample(ByVal sampletext As String) As String
         Dim returnstr As String = ""
-        matchcoll = regex_chick_name.Matches(" " + sampletext)
+        matchcoll = regex_check_name.Matches(" " + sampletext)
         For i = 0 To matchcoll.Count - 1
             ' Stops after the fifth match; the last listed value ends with "." and the others with
             ' ", ". No matches gives "".
@@ -47,9 +47,7 @@ Public Class Text_filter
         Return returnstr
     End Function
 
-    Public Function Token(ByVal file As String) As String
-        Dim countback As Integer = 0
-        Dim logikback As String = CStr(1)
+    Public Function file_sample(ByVal file As String) As String
         Try
             Dim txtreader As New IO.StreamReader(file)
             Dim stream As String = txtreader.ReadToEnd()
@@ -83,7 +81,6 @@ Public Class Text_filter
     End Function
 
     Public Function htmlfile(ByVal txt As String) As String
-        Dim countback As Integer = 0
         Select Case txt.Length
             Case Is < 100
                 Return ""
