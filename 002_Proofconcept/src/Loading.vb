@@ -1,8 +1,8 @@
 Public Class Loading
     Inherits System.Windows.Forms.Form
-    Sub New(Optional ByVal is_reult As Boolean = False)
+    Sub New(Optional ByVal is_result As Boolean = False)
         Me.InitializeComponent()
-        If is_reult = True Then
+        If is_result = True Then
         End If
     End Sub
     Private Sub Loading_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load

@@ -201,12 +201,12 @@ Partial Public Class Result_view
             If DataGridView_typed_urls.Rows.Count < 1 Then
                 ' PornTypedUrls holds value names under the TypedURLs key, and the grid shows the
                 ' address stored under each name. The key is opened writable.
-                Dim var As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\TypedURLs", True)
+                Dim typed_urls_key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\TypedURLs", True)
                 For x = 0 To PornTypedUrls.Count - 1
                     DataGridView_typed_urls.Rows.Add()
-                    DataGridView_typed_urls.Rows(x).Cells(1).Value = var.GetValue(PornTypedUrls(x))
+                    DataGridView_typed_urls.Rows(x).Cells(1).Value = typed_urls_key.GetValue(PornTypedUrls(x))
                 Next
-                var.Close()
+                typed_urls_key.Close()
             End If
         End If
 

@@ -36,11 +36,11 @@ Partial Public Class Result_view
                                 ' The path joins column 4 (folder) and column 1 (file name) with a
                                 ' backslash. For example, "C:\cache" and "a.jpg" give
                                 ' "C:\cache\a.jpg".
-                                Dim foo As String = DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)).Cells(4).Value + "\" + DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)).Cells(1).Value
+                                Dim file_path As String = DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)).Cells(4).Value + "\" + DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)).Cells(1).Value
                                 ' A file that is already gone is not counted in d, and its row
                                 ' stays, so the summary reports a shortfall.
-                                If File.Exists(foo) Then
-                                    File.Delete(foo)
+                                If File.Exists(file_path) Then
+                                    File.Delete(file_path)
                                     DataGridView_url_info.Rows.Remove(DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)))
                                     d += 1
                                 End If
@@ -50,7 +50,7 @@ Partial Public Class Result_view
                         Dim deleted_single_file As Boolean = True
                         ' For each ticked URL row, every file recorded for that URL in
                         ' temporary.urls is deleted.
-                        Dim email_file As New temporary.FileName()
+                        Dim cached_file As New temporary.FileName()
                         For Each r As DataGridViewRow In DataGridView_url.SelectedRows
                             index = -1
                             ' Entry 0 of temporary.urls is never compared. A row whose name
@@ -71,10 +71,10 @@ Partial Public Class Result_view
                                     For aa = 0 To temporary.urls(index).files.Count - 1
                                         c += 1
                                         Try
-                                            email_file = temporary.urls(index).files(aa)
-                                            Dim foo As String = email_file.folder_name + "\" + email_file.file_name
-                                            If File.Exists(foo) Then
-                                                File.Delete(foo)
+                                            cached_file = temporary.urls(index).files(aa)
+                                            Dim file_path As String = cached_file.folder_name + "\" + cached_file.file_name
+                                            If File.Exists(file_path) Then
+                                                File.Delete(file_path)
                                             End If
                                             ' Unlike the first loop, d grows even when the file no
                                             ' longer exists. Only an exception from Delete leaves
@@ -157,10 +157,10 @@ Partial Public Class Result_view
                             Try
                                 ' The cookie file is its folder (column 5) and its file name
                                 ' (column 3), as the cookie list's double click opens it.
-                                Dim foo As String = r.Cells(5).Value + "\" + r.Cells(3).Value
+                                Dim file_path As String = r.Cells(5).Value + "\" + r.Cells(3).Value
                                 ' A cookie file that is already gone is not counted in d.
-                                If File.Exists(foo) Then
-                                    File.Delete(foo)
+                                If File.Exists(file_path) Then
+                                    File.Delete(file_path)
                                     DataGridView_cookie.Rows.Remove(r)
                                     d += 1
                                 End If
@@ -194,20 +194,20 @@ Partial Public Class Result_view
                         For Each r As DataGridViewRow In DataGridView_fav.SelectedRows
                             c += 1
                             Try
-                                Dim foo As String
+                                Dim file_path As String
                                 Dim n As New FAV()
                                 For jj As Integer = 0 To GlobarVar.Porn_favs.Count - 1
                                     n = GlobarVar.Porn_favs.Item(jj)
                                     If n.name.Substring(n.name.LastIndexOf("\") + 1) = DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)).Cells(1).Value _
                                         And n.url = DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)).Cells(2).Value Then
-                                        foo = n.name
+                                        file_path = n.name
                                         Exit For
                                     End If
                                 Next
-                                ' If no favourite matched, foo is Nothing and File.Exists returns
+                                ' If no favourite matched, file_path is Nothing and File.Exists returns
                                 ' False, so the row stays and is counted as not deleted.
-                                If File.Exists(foo) Then
-                                    File.Delete(foo)
+                                If File.Exists(file_path) Then
+                                    File.Delete(file_path)
                                     DataGridView_fav.Rows.Remove(DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)))
                                     d += 1
                                 End If
@@ -239,27 +239,27 @@ Partial Public Class Result_view
                         Exit Sub
                     Case Windows.Forms.DialogResult.Yes
                         ' The key is opened writable because DeleteValue needs write access. If
-                        ' the key does not exist, rom is Nothing and every row fails without being
+                        ' the key does not exist, typed_urls_key is Nothing and every row fails without being
                         ' counted.
-                        Dim rom As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\TypedURLs", True)
+                        Dim typed_urls_key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\TypedURLs", True)
                         For Each r As DataGridViewRow In DataGridView_typed_urls.SelectedRows
                             c += 1
                             Try
-                                Dim foo As String = DataGridView_typed_urls.Rows(DataGridView_typed_urls.Rows.IndexOf(r)).Cells(1).Value
+                                Dim value_name As String = DataGridView_typed_urls.Rows(DataGridView_typed_urls.Rows.IndexOf(r)).Cells(1).Value
                                 ' Column 1 shows the stored URL text, but DeleteValue needs the
                                 ' value name. This loop maps the text back to the name kept in
                                 ' PornTypedUrls.
                                 For jj As Integer = 0 To GlobarVar.PornTypedUrls.Count - 1
-                                    If rom.GetValue(GlobarVar.PornTypedUrls.Item(jj)) = foo Then
-                                        foo = GlobarVar.PornTypedUrls.Item(jj)
+                                    If typed_urls_key.GetValue(GlobarVar.PornTypedUrls.Item(jj)) = value_name Then
+                                        value_name = GlobarVar.PornTypedUrls.Item(jj)
                                         Exit For
                                     End If
                                 Next
                                 Try
-                                    ' If no name matched, foo still holds the URL text.
+                                    ' If no name matched, value_name still holds the URL text.
                                     ' DeleteValue then throws when no value has that name, and the
                                     ' message is shown.
-                                    rom.DeleteValue(foo)
+                                    typed_urls_key.DeleteValue(value_name)
                                     DataGridView_typed_urls.Rows.Remove(DataGridView_typed_urls.Rows(DataGridView_typed_urls.Rows.IndexOf(r)))
                                     d += 1
                                 Catch ex As Exception
@@ -268,7 +268,7 @@ Partial Public Class Result_view
                             Catch ex As Exception
                             End Try
                         Next
-                        If rom IsNot Nothing Then rom.Close()
+                        If typed_urls_key IsNot Nothing Then typed_urls_key.Close()
                         If c = d Then ' tot delete
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                         Else
@@ -385,14 +385,14 @@ Partial Public Class Result_view
     ''' </summary>
     Function check_files(ByVal i As Integer) As Boolean
         Dim ret_var As Boolean = True
-        Dim email_file As New temporary.FileName()
+        Dim cached_file As New temporary.FileName()
         For k As Integer = 0 To temporary.urls(i).files.Count - 1
-            email_file = temporary.urls(i).files(k)
-            If File.Exists(email_file.folder_name + "\" + email_file.file_name) Then
+            cached_file = temporary.urls(i).files(k)
+            If File.Exists(cached_file.folder_name + "\" + cached_file.file_name) Then
                 Try
                     ' The surviving file's attributes are cleared, read-only included, before
                     ' False is reported.
-                    File.SetAttributes(email_file.folder_name + "\" + email_file.file_name, CType(0, FileAttributes))
+                    File.SetAttributes(cached_file.folder_name + "\" + cached_file.file_name, CType(0, FileAttributes))
                 Catch ex As Exception
                 End Try
                 ret_var = False

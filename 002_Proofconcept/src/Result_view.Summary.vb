@@ -23,19 +23,19 @@ Partial Public Class Result_view
             ' method a second time would add a second count line.
             p_image.Text = p_image.Text + Environment.NewLine + " (" + (PornImagFile.Count + PornImagFileName.Count).ToString + " Detected)"
             If Scan_pic_len = 0 Then
-                Dim no As New Label
-                no.AutoSize = True
-                no.BackColor = Drawing.Color.Transparent
-                no.Text = "No Image Results"
-                no.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-                no.ForeColor = Drawing.Color.Red
+                Dim no_results As New Label
+                no_results.AutoSize = True
+                no_results.BackColor = Drawing.Color.Transparent
+                no_results.Text = "No Image Results"
+                no_results.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                no_results.ForeColor = Drawing.Color.Red
 
-                p_image.Controls.Add(no)
+                p_image.Controls.Add(no_results)
 
                 ' Placed after Controls.Add and after text and font are set, because the
                 ' centring uses the label's auto-sized width. Example: form width 1000 and
                 ' label width 400 give x = 550 - 200 = 350, which is 50 px right of centre.
-                no.Location = New Point(((Me.Width / 2) + 50) - (no.Width / 2), (Me.Height / 2) - (no.Height))
+                no_results.Location = New Point(((Me.Width / 2) + 50) - (no_results.Width / 2), (Me.Height / 2) - (no_results.Height))
             Else
                 ' The select, deselect and delete panels are shared by all tabs. Any category
                 ' with results makes them visible, and nothing in this method hides them
@@ -98,16 +98,16 @@ Partial Public Class Result_view
 
             Label_video.Text = counts(1).ToString + " Videos scanned in the selected path." + Environment.NewLine + PornVideoFile.Count.ToString + " were detected as porn videos"
             If Scan_vid_len = 0 Then
-                Dim no As New Label
-                no.AutoSize = True
-                no.BackColor = Drawing.Color.Transparent
-                no.Text = "No Video Results"
-                no.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-                no.ForeColor = Drawing.Color.Red
+                Dim no_results As New Label
+                no_results.AutoSize = True
+                no_results.BackColor = Drawing.Color.Transparent
+                no_results.Text = "No Video Results"
+                no_results.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                no_results.ForeColor = Drawing.Color.Red
 
-                p_video.Controls.Add(no)
+                p_video.Controls.Add(no_results)
 
-                no.Location = New Point(((Me.Width / 2) + 50) - (no.Width / 2), (Me.Height / 2) - (no.Height))
+                no_results.Location = New Point(((Me.Width / 2) + 50) - (no_results.Width / 2), (Me.Height / 2) - (no_results.Height))
             Else
                 add_label(Panel_video_view, New Point(20, 10), VideoFile.Count.ToString + " videos were scanned and " + Scan_vid_len.ToString + " were detected as porn videos", Panel_video_view.Width - 45, 23)
                 button_select.Visible = True
@@ -162,16 +162,16 @@ Partial Public Class Result_view
             p_audio.Text = p_audio.Text + Environment.NewLine + " (" + (PornAudioFileName.Count).ToString + " Detected)"
 
             If PornAudioFileName.Count = 0 Then
-                Dim no As New Label
-                no.AutoSize = True
-                no.BackColor = Drawing.Color.Transparent
-                no.Text = "No Audio Results"
-                no.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-                no.ForeColor = Drawing.Color.Red
+                Dim no_results As New Label
+                no_results.AutoSize = True
+                no_results.BackColor = Drawing.Color.Transparent
+                no_results.Text = "No Audio Results"
+                no_results.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                no_results.ForeColor = Drawing.Color.Red
 
-                p_audio.Controls.Add(no)
+                p_audio.Controls.Add(no_results)
 
-                no.Location = New Point(((Me.Width / 2) + 50) - (no.Width / 2), (Me.Height / 2) - (no.Height))
+                no_results.Location = New Point(((Me.Width / 2) + 50) - (no_results.Width / 2), (Me.Height / 2) - (no_results.Height))
             Else
                 button_select.Visible = True
                 button_deselect.Visible = True
@@ -218,16 +218,16 @@ Partial Public Class Result_view
             p_text.Text = p_text.Text + Environment.NewLine + " (" + (porc + pors + port).ToString + " Detected)"
 
             If PornTextFile.Count = 0 Then
-                Dim no As New Label
-                no.AutoSize = True
-                no.BackColor = Drawing.Color.Transparent
-                no.Text = "No Text Results"
-                no.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-                no.ForeColor = Drawing.Color.Red
+                Dim no_results As New Label
+                no_results.AutoSize = True
+                no_results.BackColor = Drawing.Color.Transparent
+                no_results.Text = "No Text Results"
+                no_results.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                no_results.ForeColor = Drawing.Color.Red
 
-                p_text.Controls.Add(no)
+                p_text.Controls.Add(no_results)
 
-                no.Location = New Point(((Me.Width / 2) + 50) - (no.Width / 2), (Me.Height / 2) - (no.Height))
+                no_results.Location = New Point(((Me.Width / 2) + 50) - (no_results.Width / 2), (Me.Height / 2) - (no_results.Height))
             Else
 
                 button_select.Visible = True
@@ -265,16 +265,16 @@ Partial Public Class Result_view
 
             If DisguisedFile.Count = 0 Then
 
-                Dim no As New Label
-                no.AutoSize = True
-                no.BackColor = Drawing.Color.Transparent
-                no.Text = "No Disguised Files Result"
-                no.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
-                no.ForeColor = Drawing.Color.Red
+                Dim no_results As New Label
+                no_results.AutoSize = True
+                no_results.BackColor = Drawing.Color.Transparent
+                no_results.Text = "No Disguised Files Result"
+                no_results.Font = New Drawing.Font("Verdana", 30, FontStyle.Bold, GraphicsUnit.Point, CType(0, Byte))
+                no_results.ForeColor = Drawing.Color.Red
 
-                p_disguised.Controls.Add(no)
+                p_disguised.Controls.Add(no_results)
 
-                no.Location = New Point(((Me.Width / 2) + 50) - (no.Width / 2), (Me.Height / 2) - (no.Height))
+                no_results.Location = New Point(((Me.Width / 2) + 50) - (no_results.Width / 2), (Me.Height / 2) - (no_results.Height))
             Else
 
                 button_select.Visible = True

@@ -56,14 +56,14 @@ Partial Public Class Result_view
                                     ' below.
                                     data_grid.Rows(x).Cells(3).Value = "0"
                                     If CheckBox_video_skin.Checked = True Then
-                                        Dim xx As PornOpject.PornImage
+                                        Dim video As PornOpject.PornImage
                                         For i As Integer = 0 To GlobarVar.PornVideoFile.Count - 1
-                                            xx = GlobarVar.PornVideoFile(i)
-                                            If xx.fileName = myFilename Then
+                                            video = GlobarVar.PornVideoFile(i)
+                                            If video.fileName = myFilename Then
                                                 ' The For bound was read once before the loop, so it
                                                 ' stops after the first match rather than carry on
                                                 ' past the shortened list.
-                                                GlobarVar.PornVideoFile.Remove(xx)
+                                                GlobarVar.PornVideoFile.Remove(video)
                                                 Exit For
                                             End If
                                         Next
@@ -118,7 +118,7 @@ Partial Public Class Result_view
 
         If Label_video_page_no.Text = Nothing Then Exit Sub
         Dim i As Integer = 0
-        Dim cheak_id As Integer = CInt(Label_video_page_no.Text)
+        Dim slot As Integer = CInt(Label_video_page_no.Text)
         Try
             Dim check_array() As CheckBox
             Dim data_grid As DataGridView
@@ -131,22 +131,22 @@ Partial Public Class Result_view
             End If
             ' The search starts at the current page's first index but runs to the end of the
             ' array, not the end of the page.
-            cheak_id = (cheak_id - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-            If exsist_checks(check_array, cheak_id, check_array.Length - 1) = False Then
+            slot = (slot - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
+            If exsist_checks(check_array, slot, check_array.Length - 1) = False Then
                 MessageBox.Show("Select an video to show its properties..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            For i = cheak_id To check_array.Length - 1
+            For i = slot To check_array.Length - 1
                 If check_array(i) IsNot Nothing Then
                     If check_array(i).Checked = True Then
-                        cheak_id = i
+                        slot = i
                         Exit For
                     End If
                 End If
             Next i
-            ' Nothing checked was turned away above, so cheak_id is the first checked slot. Any
+            ' Nothing checked was turned away above, so slot is the first checked slot. Any
             ' exception here is ignored without a message.
-            MessageBox.Show(properties(data_grid.Rows(cheak_id)) _
+            MessageBox.Show(properties(data_grid.Rows(slot)) _
                           , "Properties", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
 

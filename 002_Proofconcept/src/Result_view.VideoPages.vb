@@ -62,7 +62,7 @@ Partial Public Class Result_view
         ' The page start is (page - 1) times the page size. With 4 per line and 3 per column, page
         ' 3 covers indexes 24 to 35.
         from = (from - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-        Dim too As Integer = CType((no_of_pic_atline * no_of_pic_atcolumn) + from, Integer)
+        Dim too As Integer = (no_of_pic_atline * no_of_pic_atcolumn) + from
         Dim panels() As Panel
         If CheckBox_image_skin.Checked Then
             checks = checks_image1
@@ -92,7 +92,7 @@ Partial Public Class Result_view
         Dim checks() As CheckBox
         Dim from As Integer = CType(Label_image_page_no.Text, Integer)
         from = (from - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-        Dim too As Integer = CType((no_of_pic_atline * no_of_pic_atcolumn) + from, Integer)
+        Dim too As Integer = (no_of_pic_atline * no_of_pic_atcolumn) + from
         Dim panels() As Panel
         If CheckBox_image_skin.Checked Then
             checks = checks_image1
@@ -121,7 +121,7 @@ Partial Public Class Result_view
         Dim grid As DataGridView
         Dim from As Integer = CType(Label_image_page_no.Text, Integer)
         from = (from - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-        Dim too As Integer = CType((no_of_pic_atline * no_of_pic_atcolumn) + from, Integer)
+        Dim too As Integer = (no_of_pic_atline * no_of_pic_atcolumn) + from
 
         Dim no_of_page As Integer
         If CheckBox_image_skin.Checked Then
@@ -174,7 +174,7 @@ Partial Public Class Result_view
         Dim grid As DataGridView
         Dim from As Integer = CType(Label_image_page_no.Text, Integer)
         from = (from - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-        Dim too As Integer = CType((no_of_pic_atline * no_of_pic_atcolumn) + from, Integer)
+        Dim too As Integer = (no_of_pic_atline * no_of_pic_atcolumn) + from
 
         Dim no_of_page As Integer
         If CheckBox_image_skin.Checked Then
@@ -579,7 +579,7 @@ Partial Public Class Result_view
         Dim grid As DataGridView
         Dim from As Integer = CType(Label_video_page_no.Text, Integer)
         from = (from - 1) * (no_of_pic_atline * no_of_pic_atcolumn)
-        Dim too As Integer = CType((no_of_pic_atline * no_of_pic_atcolumn) + from, Integer)
+        Dim too As Integer = (no_of_pic_atline * no_of_pic_atcolumn) + from
 
 
         If CheckBox_video_skin.Checked Then
