@@ -144,7 +144,7 @@ Partial Public Class Configration_form
     End Sub
 
     Private Sub button_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_help.Click
-        Dim runme As String = "hh.exe"
+        Dim help_viewer As String = "hh.exe"
         Dim param As String
 
         ' The help topic follows the first page reporting CanFocus. Multimedia is tested first,
@@ -168,7 +168,7 @@ Partial Public Class Configration_form
         ' A failure to start hh.exe, such as the program not being found, is shown in a message
         ' box instead of being raised.
         Try
-            Process.Start(runme, param)
+            Process.Start(help_viewer, param)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

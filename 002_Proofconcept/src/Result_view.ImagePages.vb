@@ -24,25 +24,25 @@ Partial Public Class Result_view
             Next
             If DataGridView1.SelectedRows.Count > 0 Then
                 If MessageBox.Show("Are you sure you want to remove the selected files from the safe list?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    Dim S As String
+                    Dim safe_path As String
                     Dim p As PornOpject.Porn
 
-                    For Each i As DataGridViewRow In DataGridView1.SelectedRows
+                    For Each row As DataGridViewRow In DataGridView1.SelectedRows
                         ' An exception on one row is discarded and the loop goes on with the next
                         ' row.
                         Try
                             ' The key is folder (cell 5), name (cell 1) and extension (cell 2).
                             ' Example: "C:\docs" + "\" + "a" + "." + "txt" gives "C:\docs\a.txt".
                             ' It must match the form used in Saflist and in fileName.
-                            S = i.Cells(5).Value + "\" + i.Cells(1).Value + "." + i.Cells(2).Value
+                            safe_path = row.Cells(5).Value + "\" + row.Cells(1).Value + "." + row.Cells(2).Value
 
-                            GlobarVar.Saflist.Remove(S)
+                            GlobarVar.Saflist.Remove(safe_path)
                             For counter As Integer = 0 To GlobarVar.PornTextFile.Count - 1
                                 p = GlobarVar.PornTextFile(counter)
-                                If S = p.fileName Then
+                                If safe_path = p.fileName Then
                                     ' The first scan result with the same path wins. If none
                                     ' matches, the cell keeps its value.
-                                    i.Cells(3).Value = p.obscene
+                                    row.Cells(3).Value = p.obscene
                                     Exit For
                                 End If
                             Next
@@ -57,18 +57,18 @@ Partial Public Class Result_view
             ' The audio tab acts on the grid's own selection, not on a ticked column.
             If DataGridView2_Audio.SelectedRows.Count > 0 Then
                 If MessageBox.Show("Are you sure you want to remove the selected files from the safe list?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    Dim S As String
+                    Dim safe_path As String
                     Dim p As PornOpject.Porn
-                    For Each i As DataGridViewRow In DataGridView2_Audio.SelectedRows
+                    For Each row As DataGridViewRow In DataGridView2_Audio.SelectedRows
                         Try
                             ' The audio grid keeps folder in cell 3, name in cell 0 and extension
                             ' in cell 1.
-                            S = i.Cells(3).Value + "\" + i.Cells(0).Value + "." + i.Cells(1).Value
-                            GlobarVar.AudioSafelist.Remove(S)
+                            safe_path = row.Cells(3).Value + "\" + row.Cells(0).Value + "." + row.Cells(1).Value
+                            GlobarVar.AudioSafelist.Remove(safe_path)
                             For counter As Integer = 0 To GlobarVar.PornAudioFileName.Count - 1
                                 p = GlobarVar.PornAudioFileName(counter)
-                                If S = p.fileName Then
-                                    i.Cells(2).Value = p.obscene
+                                If safe_path = p.fileName Then
+                                    row.Cells(2).Value = p.obscene
                                     Exit For
                                 End If
                             Next
@@ -82,17 +82,17 @@ Partial Public Class Result_view
         ElseIf p_disguised.CanFocus = True Then
             If DataGridView_disguised.SelectedRows.Count > 0 Then
                 If MessageBox.Show("Are you sure you want to remove the selected files from the safe list?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    For Each i As DataGridViewRow In DataGridView_disguised.SelectedRows
-                        Dim S As String
+                    For Each row As DataGridViewRow In DataGridView_disguised.SelectedRows
+                        Dim safe_path As String
                         Try
                             ' Disguised entries are keyed by folder (cell 2) and name (cell 0)
                             ' with no extension added.
-                            S = i.Cells(2).Value + "\" + i.Cells(0).Value
-                            GlobarVar.DisguisedSafelist.Remove(S)
-                            Dim f As New System.IO.FileInfo(S)
+                            safe_path = row.Cells(2).Value + "\" + row.Cells(0).Value
+                            GlobarVar.DisguisedSafelist.Remove(safe_path)
+                            Dim f As New System.IO.FileInfo(safe_path)
                             ' The cell is refreshed from the file itself rather than from a scan
                             ' result.
-                            i.Cells(3).Value = f.LastAccessTime
+                            row.Cells(3).Value = f.LastAccessTime
                         Catch ex As Exception
                         End Try
                     Next
@@ -104,22 +104,22 @@ Partial Public Class Result_view
     End Sub
 
     ''' <summary>shows the full version message when ever the selected sorting property is changed</summary>
-    Private Sub sort_alph_text_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_alph_text.Click
+    Private Sub sort_alph_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_alph_text.Click
         getMessage()
     End Sub
-    Private Sub sort_data_text_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_data_text.Click
+    Private Sub sort_data_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_data_text.Click
         getMessage()
     End Sub
-    Private Sub sort_obsc_text_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_obsc_text.Click
+    Private Sub sort_obsc_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_obsc_text.Click
         getMessage()
     End Sub
-    Private Sub sort_path_text_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_path_text.Click
+    Private Sub sort_path_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_path_text.Click
         getMessage()
     End Sub
-    Private Sub sort_size_text_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_size_text.Click
+    Private Sub sort_size_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_size_text.Click
         getMessage()
     End Sub
-    Private Sub sort_type_text_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_type_text.Click
+    Private Sub sort_type_text_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_type_text.Click
         getMessage()
     End Sub
 
@@ -216,7 +216,7 @@ Partial Public Class Result_view
     End Sub
 
     ''' <summary>mutual confirmation of the checkboxes regarding skinned image</summary>
-    Private Sub CheckBox_image_skin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_image_skin.Click
+    Private Sub CheckBox_image_skin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_image_skin.Click
         ' This runs on Click, after the CheckBox has already toggled itself. Setting the other
         ' box's Checked in code raises no Click, so the two handlers never call each other.
         If CheckBox_image_skin.Checked Then
@@ -254,7 +254,7 @@ Partial Public Class Result_view
     End Sub
 
     ''' <summary>mutual confirmation of the checkboxes regarding name usage of the image</summary>
-    Private Sub CheckBox_image_name_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_image_name.Click
+    Private Sub CheckBox_image_name_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_image_name.Click
         If CheckBox_image_name.Checked Then
             CheckBox_image_skin.Checked = False
             Panel_image_view.Controls.Clear()
@@ -386,22 +386,22 @@ exit_loop2:
 
 #Region "sort"
     ''' <summary>shows the full version message when sorting the image result is asked for</summary>
-    Private Sub sort_alph_image_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_alph_image.Click
+    Private Sub sort_alph_image_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_alph_image.Click
         getMessage()
     End Sub
-    Private Sub sort_data_image_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_data_image.Click
+    Private Sub sort_data_image_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_data_image.Click
         getMessage()
     End Sub
-    Private Sub sort_obsc_image_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_obsc_image.Click
+    Private Sub sort_obsc_image_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_obsc_image.Click
         getMessage()
     End Sub
-    Private Sub sort_path_image_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_path_image.Click
+    Private Sub sort_path_image_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_path_image.Click
         getMessage()
     End Sub
-    Private Sub sort_size_image_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_size_image.Click
+    Private Sub sort_size_image_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_size_image.Click
         getMessage()
     End Sub
-    Private Sub sort_type_image_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_type_image.Click
+    Private Sub sort_type_image_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles sort_type_image.Click
         getMessage()
     End Sub
 #End Region
@@ -521,11 +521,11 @@ exit_loop2:
             k = Math.Floor(Panel_image_view.Controls.IndexOf(sender) / 5)
             k = k + ((CInt(Label_image_page_no.Text) - 1) * (no_of_pic_atline * no_of_pic_atcolumn))
 
-            Dim ima As Image
+            Dim image_form As Image
             ' The title joins the path in cell 3 and cell 6 with a space, a double quote and a
             ' space.
-            ima = New Image(datagrid.Rows(k).Cells(3).Value.ToString, datagrid.Rows(k).Cells(3).Value.ToString + " "" " + datagrid.Rows(k).Cells(6).Value.ToString, properties(datagrid.Rows(k)), False)
-            ima.ShowDialog()
+            image_form = New Image(datagrid.Rows(k).Cells(3).Value.ToString, datagrid.Rows(k).Cells(3).Value.ToString + " "" " + datagrid.Rows(k).Cells(6).Value.ToString, properties(datagrid.Rows(k)), False)
+            image_form.ShowDialog()
 
         ElseIf SimpleTabControl1.SelectedItem Is p_video Then
             Dim datagrid As DataGridView

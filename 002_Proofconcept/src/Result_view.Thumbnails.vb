@@ -17,7 +17,7 @@ Partial Public Class Result_view
             ' Each tile takes 145 px across and 165 px down. Example: a 600 px wide panel holds
             ' Math.Floor(600 / 145) = 4 tiles per line.
             no_of_pic_atline = Math.Floor(Panel_video_view.Width / 145)
-            no_of_pic_atcolumn = Math.Floor((Panel_image_view.Height - first_vertical_location + 20) / 165)
+            no_of_pic_atcolumn = Math.Floor((Panel_image_view.Height - first_vertical_location + 20) / vertical_space)
             ' Static keeps the counter between calls and nothing here resets it, so a second call
             ' keeps counting rows from where the first one stopped.
             Static flag_p0 As Integer = 0
@@ -44,7 +44,7 @@ Partial Public Class Result_view
                     j = datagrid_image1.Rows.Count
                     ' k is the y of the last line to draw. When the count fills whole lines, the
                     ' last line is one step higher, which the next check handles.
-                    k = Math.Floor(datagrid_image1.Rows.Count / no_of_pic_atline) * 165 + first_vertical_location
+                    k = Math.Floor(datagrid_image1.Rows.Count / no_of_pic_atline) * vertical_space + first_vertical_location
                     If datagrid_image1.Rows.Count Mod no_of_pic_atline = 0 Then
                         k -= vertical_space
                     End If
@@ -148,7 +148,7 @@ Partial Public Class Result_view
             v = no_of_pic_atcolumn * vertical_space + first_vertical_location - vertical_space
         Else
             h = datagrid.Rows.Count - flag_image_final_porn
-            v = Math.Ceiling(h / no_of_pic_atline) * 165 + first_vertical_location - 165
+            v = Math.Ceiling(h / no_of_pic_atline) * vertical_space + first_vertical_location - vertical_space
         End If
         For i = first_vertical_location To v Step vertical_space
             For j = horsuntal_space To no_of_pic_atline * 145 Step 145
@@ -220,7 +220,7 @@ Partial Public Class Result_view
             page_v = no_of_pic_atcolumn * vertical_space + first_vertical_location - vertical_space
         Else
             page_h = datagrid.Rows.Count - flag_video_final_porn
-            page_v = Math.Ceiling(page_h / no_of_pic_atline) * 165 + first_vertical_location - 165
+            page_v = Math.Ceiling(page_h / no_of_pic_atline) * vertical_space + first_vertical_location - vertical_space
         End If
 
         For i = first_vertical_location To page_v Step vertical_space

@@ -16,8 +16,8 @@ Partial Public Class Result_view
             ' Cell 6 holds quoted positions. Splitting on the quote and skipping the last piece
             ' turns a"b" into {a, b, ""}, which adds " And a And b" to the folder.
             If row.Cells(6).Value.ToString <> "" Then
-                Dim a() As Char = {""""}
-                Dim t() As String = row.Cells(6).Value.ToString.Split(a)
+                Dim quote() As Char = {""""}
+                Dim t() As String = row.Cells(6).Value.ToString.Split(quote)
                 For k As Integer = 0 To t.Length - 2
                     possition = possition & " And " & t(k)
                 Next
@@ -326,7 +326,7 @@ Partial Public Class Result_view
     ''' unchecked, so it is set back on here. Together with the name box this keeps exactly one of
     ''' the two on.
     ''' </summary>
-    Private Sub CheckBox_video_skin_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_video_skin.Click
+    Private Sub CheckBox_video_skin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_video_skin.Click
         If CheckBox_video_skin.Checked Then
 
             CheckBox_video_name.Checked = False
@@ -363,7 +363,7 @@ Partial Public Class Result_view
         End If
     End Sub
 
-    Private Sub CheckBox_video_name_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_video_name.Click
+    Private Sub CheckBox_video_name_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_video_name.Click
         If CheckBox_video_name.Checked Then
             CheckBox_video_skin.Checked = False
             Panel_video_view.Controls.Clear()
@@ -487,32 +487,32 @@ Partial Public Class Result_view
 
     End Sub
 
-    Private Sub sort_alph_video_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_alph_video.Click
+    Private Sub sort_alph_video_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_alph_video.Click
         getMessage()
 
     End Sub
 
-    Private Sub sort_date_video_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_date_video.Click
+    Private Sub sort_date_video_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_date_video.Click
         getMessage()
 
     End Sub
 
-    Private Sub sort_obsc_video_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_obsc_video.Click
+    Private Sub sort_obsc_video_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_obsc_video.Click
         getMessage()
 
     End Sub
 
-    Private Sub sort_path_video_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_path_video.Click
+    Private Sub sort_path_video_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_path_video.Click
         getMessage()
 
     End Sub
 
-    Private Sub sort_size_video_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_size_video.Click
+    Private Sub sort_size_video_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_size_video.Click
         getMessage()
 
     End Sub
 
-    Private Sub sort_type_video_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_type_video.Click
+    Private Sub sort_type_video_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sort_type_video.Click
         getMessage()
 
     End Sub
