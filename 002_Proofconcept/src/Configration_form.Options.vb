@@ -19,7 +19,7 @@ Partial Public Class Configration_form
                 ' HTCLIENT (1) becomes HTCAPTION (2), so Windows starts a window drag on a press
                 ' anywhere in the client area. Controls on the form get their own hit tests and
                 ' are not affected.
-                If m.Result = New IntPtr(1) Then m.Result = New IntPtr(2)
+                If m.Result = New IntPtr(HTCLIENT) Then m.Result = New IntPtr(HTCAPTION)
 
             Case Else
                 ' &H112 is WM_SYSCOMMAND. Windows uses the low four bits of WParam internally, so

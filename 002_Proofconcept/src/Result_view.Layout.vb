@@ -16,8 +16,8 @@ Partial Public Class Result_view
                 MyBase.WndProc(m)
                 ' A hit-test answer of 1 (client area) is changed to 2 (caption), so pressing
                 ' anywhere on the form drags it like a title bar.
-                If m.Result = CType(1, IntPtr) Then
-                    m.Result = CType(2, IntPtr)
+                If m.Result = New IntPtr(HTCLIENT) Then
+                    m.Result = New IntPtr(HTCAPTION)
                 End If
                 Return
             ' &H112 is WM_SYSCOMMAND.
