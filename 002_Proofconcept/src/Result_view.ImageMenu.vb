@@ -5,7 +5,7 @@ Partial Public Class Result_view
 
     ''' <summary>
     ''' Same deletion as menu_image_delete_Click, callable from outside the menu. Counters:
-    ''' SucessedFiles counts checked slots attempted, exceptionFiles counts files actually deleted.
+    ''' attempted counts checked slots, deleted counts files actually deleted.
     ''' </summary>
     Public Sub confirm_delete_images()
         ' In VB a String compared with = Nothing is also true for "", so a blank page label (no
@@ -35,9 +35,9 @@ Partial Public Class Result_view
             MessageBox.Show("Select an image to Delete..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
-        Dim exceptionFiles As Integer = 0
-        Dim SucessedFiles As Integer = 0
-        Dim fileToMove As String
+        Dim deleted As Integer = 0
+        Dim attempted As Integer = 0
+        Dim file_path As String
         Select Case MessageBox.Show("Are you sure you want to delete the selected files?", _
                                     "Message", _
                                     MessageBoxButtons.YesNoCancel, _
@@ -65,7 +65,7 @@ Partial Public Class Result_view
                     Dim reline As Integer = _
                     If(checks(i) IsNot Nothing AndAlso checks(i).Checked, 1, 0)
                     If reline = 1 Then
-                        SucessedFiles += 1
+                        attempted += 1
                         Try
                             'backup
                             Try
@@ -76,9 +76,9 @@ Partial Public Class Result_view
                                     Dim c() As Char = {Chr(34)}
                                     Dim strs As String() = datagrid.Rows(i).Cells(6).Value.ToString.Split(c)
                                     For j As Integer = 0 To strs.Length - 2
-                                        fileToMove = strs(j)
-                                        If File.Exists(fileToMove) = True Then
-                                            File.Delete(fileToMove)
+                                        file_path = strs(j)
+                                        If File.Exists(file_path) = True Then
+                                            File.Delete(file_path)
                                         End If
                                     Next
                                 End If
@@ -89,19 +89,19 @@ Partial Public Class Result_view
                             End Try
                             ' Cell 3 holds the image path. It is overwritten with "0" only after a
                             ' successful delete, which marks the row for delete_mark_rows.
-                            fileToMove = datagrid.Rows(i).Cells(3).Value.ToString
-                            If File.Exists(fileToMove) = True Then
-                                File.Delete(fileToMove)
+                            file_path = datagrid.Rows(i).Cells(3).Value.ToString
+                            If File.Exists(file_path) = True Then
+                                File.Delete(file_path)
                                 datagrid.Rows(i).Cells(3).Value = "0"
                                 If CheckBox_image_skin.Checked Then
-                                    Dim file_ As PornOpject.PornImage = Nothing
+                                    Dim picture As PornOpject.PornImage = Nothing
                                     For j As Integer = 0 To GlobarVar.PornImagFile.Count - 1
-                                        file_ = DirectCast(GlobarVar.PornImagFile.Item(j), PornOpject.PornImage)
+                                        picture = DirectCast(GlobarVar.PornImagFile.Item(j), PornOpject.PornImage)
                                         ' Only the first entry with a matching fileName is
                                         ' removed. Exit For matters because Remove shifts the list
                                         ' while the For bound stays fixed.
-                                        If file_.fileName = fileToMove Then
-                                            GlobarVar.PornImagFile.Remove(file_)
+                                        If picture.fileName = file_path Then
+                                            GlobarVar.PornImagFile.Remove(picture)
                                             Exit For
                                         End If
                                     Next
@@ -109,9 +109,9 @@ Partial Public Class Result_view
                                     ' image as checked.
                                     checks_image1(i) = Nothing
                                 Else
-                                    If GlobarVar.PornImagFileName.Contains(fileToMove) Then
+                                    If GlobarVar.PornImagFileName.Contains(file_path) Then
                                         Try
-                                            GlobarVar.PornImagFileName.Remove(fileToMove)
+                                            GlobarVar.PornImagFileName.Remove(file_path)
                                         Catch ex As Exception
 
                                         End Try
@@ -119,7 +119,7 @@ Partial Public Class Result_view
                                     checks_image2(i) = Nothing
                                 End If
 
-                                exceptionFiles += 1
+                                deleted += 1
                             End If
                         Catch ex As Exception
                             'skip
@@ -142,12 +142,12 @@ Partial Public Class Result_view
                     Call fill_image_skin(datagrid_image2, no_of_image_pages_name, Label_image_page_no, Panel_image_view, checks, Label_image_page_count)
                 End If
                 Panel_del_image.Visible = False
-                If SucessedFiles = exceptionFiles Then
+                If attempted = deleted Then
                     MessageBox.Show("Deletion performed successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                 Else
                     ' Reads like "2 file is deleted from 3 files": deleted count first, then
                     ' checked count.
-                    MessageBox.Show(((exceptionFiles.ToString + " file is deleted") + " from ") & SucessedFiles.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show(((deleted.ToString + " file is deleted") + " from ") & attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
 
             Case DialogResult.Cancel
@@ -182,15 +182,15 @@ Partial Public Class Result_view
             last_no = checks.Length
         End If
 
-        Dim exceptionFiles As Integer = 0
-        Dim SucessedFiles As Integer = 0
-        Dim fileToMove As String
+        Dim deleted As Integer = 0
+        Dim attempted As Integer = 0
+        Dim file_path As String
 
         For i As Integer = current_no To last_no - 1
             Dim reline As Integer = _
             If(checks(i) IsNot Nothing AndAlso checks(i).Checked, 1, 0)
             If reline = 1 Then
-                SucessedFiles += 1
+                attempted += 1
                 Try
                     'backup
                     Try
@@ -200,37 +200,37 @@ Partial Public Class Result_view
                             Dim c() As Char = {Chr(34)}
                             Dim strs As String() = datagrid.Rows(i).Cells(6).Value.ToString.Split(c)
                             For j As Integer = 0 To strs.Length - 2
-                                fileToMove = strs(j)
-                                If File.Exists(fileToMove) = True Then
-                                    File.Delete(fileToMove)
+                                file_path = strs(j)
+                                If File.Exists(file_path) = True Then
+                                    File.Delete(file_path)
                                 End If
                             Next
                         End If
                     Catch ex As Exception
 
                     End Try
-                    fileToMove = datagrid.Rows(i).Cells(3).Value.ToString
-                    If File.Exists(fileToMove) = True Then
-                        File.Delete(fileToMove)
+                    file_path = datagrid.Rows(i).Cells(3).Value.ToString
+                    If File.Exists(file_path) = True Then
+                        File.Delete(file_path)
                         ' "0" in cell 3 marks the row for removal by delete_mark_rows below.
                         datagrid.Rows(i).Cells(3).Value = "0"
                         If CheckBox_image_skin.Checked Then
-                            Dim file_ As PornOpject.PornImage = Nothing
+                            Dim picture As PornOpject.PornImage = Nothing
                             For j As Integer = 0 To GlobarVar.PornImagFile.Count - 1
-                                file_ = DirectCast(GlobarVar.PornImagFile.Item(j), PornOpject.PornImage)
-                                If file_.fileName = fileToMove Then
+                                picture = DirectCast(GlobarVar.PornImagFile.Item(j), PornOpject.PornImage)
+                                If picture.fileName = file_path Then
                                     ' Exit For is needed because Remove shifts the list during the
                                     ' indexed loop.
-                                    GlobarVar.PornImagFile.Remove(file_)
+                                    GlobarVar.PornImagFile.Remove(picture)
                                     Exit For
                                 End If
                             Next
                             ' A slot set to Nothing reads as unchecked from then on.
                             checks_image1(i) = Nothing
                         Else
-                            If GlobarVar.PornImagFileName.Contains(fileToMove) Then
+                            If GlobarVar.PornImagFileName.Contains(file_path) Then
                                 Try
-                                    GlobarVar.PornImagFileName.Remove(fileToMove)
+                                    GlobarVar.PornImagFileName.Remove(file_path)
                                 Catch ex As Exception
 
                                 End Try
@@ -238,7 +238,7 @@ Partial Public Class Result_view
                             checks_image2(i) = Nothing
                         End If
 
-                        exceptionFiles += 1
+                        deleted += 1
                     End If
                 Catch ex As Exception
                     'skip
@@ -260,10 +260,10 @@ Partial Public Class Result_view
             Call fill_image_skin(datagrid_image2, no_of_image_pages_name, Label_image_page_no, Panel_image_view, checks, Label_image_page_count)
         End If
         Panel_del_image.Visible = False
-        If SucessedFiles = exceptionFiles Then
+        If attempted = deleted Then
             MessageBox.Show("Deletion performed successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
         Else
-            MessageBox.Show(((exceptionFiles.ToString + " file is deleted") + " from ") & SucessedFiles.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(((deleted.ToString + " file is deleted") + " from ") & attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
 
     End Sub
@@ -319,8 +319,8 @@ Partial Public Class Result_view
     End Sub
 
     ''' <summary>
-    ''' Copies checked files of the current page into a chosen folder. exceptionFiles counts checked
-    ''' slots and successFiles counts copies made.
+    ''' Copies checked files of the current page into a chosen folder. attempted counts checked
+    ''' slots and copied counts copies made.
     ''' </summary>
     Private Sub menu_image_copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_image_copy.Click
         If Label_image_page_no.Text = Nothing Then
@@ -346,9 +346,9 @@ Partial Public Class Result_view
             Exit Sub
         End If
         FolderBrowserDialog1.Description = "Please select the Destination"
-        Dim successFiles As Integer = 0
-        Dim exceptionFiles As Integer = 0
-        Dim fileToMove As String
+        Dim copied As Integer = 0
+        Dim attempted As Integer = 0
+        Dim file_path As String
         Dim targetfilePath As String
         Dim targetfile As String
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
@@ -360,9 +360,9 @@ Partial Public Class Result_view
                 Dim reline As Integer = _
                 If(checks(i) IsNot Nothing AndAlso checks(i).Checked, 1, 0)
                 If reline = 1 Then
-                    exceptionFiles += 1
+                    attempted += 1
                     Try
-                        fileToMove = datagrid.Rows(i).Cells(3).Value.ToString
+                        file_path = datagrid.Rows(i).Cells(3).Value.ToString
                         ' Cell 0 is the file name used at the target, cell 3 the source path.
                         ' Files with the same name from different sources collide here.
                         targetfilePath = FolderBrowserDialog1.SelectedPath & "\" & datagrid.Rows(i).Cells(0).Value.ToString
@@ -386,14 +386,14 @@ Partial Public Class Result_view
                                 Catch ex As Exception
 
                                 End Try
-                                File.Copy(fileToMove, targetfilePath, True)
-                                successFiles += 1
+                                File.Copy(file_path, targetfilePath, True)
+                                copied += 1
                             End If
                         Else
                             ' Without the overwrite flag this throws if the file appears
                             ' meanwhile; the Catch shows why and leaves it uncounted.
-                            File.Copy(fileToMove, targetfilePath)
-                            successFiles += 1
+                            File.Copy(file_path, targetfilePath)
+                            copied += 1
                         End If
                     Catch ex As Exception
                         MsgBox(ex.Message)
@@ -401,12 +401,12 @@ Partial Public Class Result_view
                 End If
             Next
             Panel_del_image.Visible = False
-            If successFiles = exceptionFiles Then
+            If copied = attempted Then
                 MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
             Else
                 ' Reads like "3 file is copied from 5 files": copied count first, then checked
                 ' count.
-                MessageBox.Show(successFiles.ToString + " file is copied from " + exceptionFiles.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show(copied.ToString + " file is copied from " + attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         End If
 
@@ -440,9 +440,9 @@ Partial Public Class Result_view
             MessageBox.Show("Select an image to Delete..!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
-        Dim exceptionFiles As Integer = 0
-        Dim SucessedFiles As Integer = 0
-        Dim fileToMove As String
+        Dim deleted As Integer = 0
+        Dim attempted As Integer = 0
+        Dim file_path As String
         Select Case MessageBox.Show("Are you sure you want to delete the selected files?", _
                                     "Message", _
                                     MessageBoxButtons.YesNoCancel, _
@@ -468,7 +468,7 @@ Partial Public Class Result_view
                     Dim reline As Integer = _
                     If(checks(i) IsNot Nothing AndAlso checks(i).Checked, 1, 0)
                     If reline = 1 Then
-                        SucessedFiles += 1
+                        attempted += 1
                         Try
                             'backup
                             Try
@@ -478,9 +478,9 @@ Partial Public Class Result_view
                                     Dim c() As Char = {Chr(34)}
                                     Dim strs As String() = datagrid.Rows(i).Cells(6).Value.ToString.Split(c)
                                     For j As Integer = 0 To strs.Length - 2
-                                        fileToMove = strs(j)
-                                        If File.Exists(fileToMove) = True Then
-                                            File.Delete(fileToMove)
+                                        file_path = strs(j)
+                                        If File.Exists(file_path) = True Then
+                                            File.Delete(file_path)
                                         End If
                                     Next
                                 End If
@@ -489,20 +489,20 @@ Partial Public Class Result_view
                                 ' Catch shows why, and the slot is not counted as deleted.
                                 Throw
                             End Try
-                            fileToMove = datagrid.Rows(i).Cells(3).Value.ToString
-                            If File.Exists(fileToMove) = True Then
-                                File.Delete(fileToMove)
+                            file_path = datagrid.Rows(i).Cells(3).Value.ToString
+                            If File.Exists(file_path) = True Then
+                                File.Delete(file_path)
                                 ' "0" marks the row; rows whose file was already missing keep
                                 ' their path and stay in the grid.
                                 datagrid.Rows(i).Cells(3).Value = "0"
                                 If CheckBox_image_skin.Checked Then
-                                    Dim file_ As PornOpject.PornImage = Nothing
+                                    Dim picture As PornOpject.PornImage = Nothing
                                     For j As Integer = 0 To GlobarVar.PornImagFile.Count - 1
-                                        file_ = DirectCast(GlobarVar.PornImagFile.Item(j), PornOpject.PornImage)
-                                        If file_.fileName = fileToMove Then
+                                        picture = DirectCast(GlobarVar.PornImagFile.Item(j), PornOpject.PornImage)
+                                        If picture.fileName = file_path Then
                                             ' Exit For keeps the fixed For bound from running past
                                             ' the shortened list.
-                                            GlobarVar.PornImagFile.Remove(file_)
+                                            GlobarVar.PornImagFile.Remove(picture)
                                             Exit For
                                         End If
                                     Next
@@ -510,9 +510,9 @@ Partial Public Class Result_view
                                     ' again.
                                     checks_image1(i) = Nothing
                                 Else
-                                    If GlobarVar.PornImagFileName.Contains(fileToMove) Then
+                                    If GlobarVar.PornImagFileName.Contains(file_path) Then
                                         Try
-                                            GlobarVar.PornImagFileName.Remove(fileToMove)
+                                            GlobarVar.PornImagFileName.Remove(file_path)
                                         Catch ex As Exception
 
                                         End Try
@@ -520,7 +520,7 @@ Partial Public Class Result_view
                                     checks_image2(i) = Nothing
                                 End If
 
-                                exceptionFiles += 1
+                                deleted += 1
                             End If
                         Catch ex As Exception
                             'skip
@@ -541,10 +541,10 @@ Partial Public Class Result_view
                     Call fill_image_skin(datagrid_image2, no_of_image_pages_name, Label_image_page_no, Panel_image_view, checks, Label_image_page_count)
                 End If
 
-                If SucessedFiles = exceptionFiles Then
+                If attempted = deleted Then
                     MessageBox.Show("Deletion performed successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                 Else
-                    MessageBox.Show(((exceptionFiles.ToString + " file is deleted") + " from ") & SucessedFiles.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show(((deleted.ToString + " file is deleted") + " from ") & attempted.ToString + " files", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
 
             Case DialogResult.Cancel

@@ -8,10 +8,10 @@ Partial Public Class Result_view
     ''' the sections after it are skipped. No only skips the current section.
     ''' </summary>
     Private Sub menu_internet_delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menu_internet_delete.Click
-        ' c counts items attempted and d counts items deleted. They are not reset between
+        ' attempted counts items attempted and deleted counts items deleted. They are not reset between
         ' sections, so each section's summary includes the totals of the sections run before it.
-        Dim c As Integer = 0
-        Dim d As Integer = 0
+        Dim attempted As Integer = 0
+        Dim deleted As Integer = 0
         If CheckBox_internet_temporary.Checked Then
             For i = 0 To DataGridView_url_info.Rows.Count - 1
                 ' A row is selected exactly when its first-column tick is true, and the deletion
@@ -31,18 +31,18 @@ Partial Public Class Result_view
                     Case Windows.Forms.DialogResult.Yes
                         Panel_del_internet.Visible = True
                         For Each r As DataGridViewRow In DataGridView_url_info.SelectedRows
-                            c += 1
+                            attempted += 1
                             Try
                                 ' The path joins column 4 (folder) and column 1 (file name) with a
                                 ' backslash. For example, "C:\cache" and "a.jpg" give
                                 ' "C:\cache\a.jpg".
                                 Dim file_path As String = DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)).Cells(4).Value + "\" + DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)).Cells(1).Value
-                                ' A file that is already gone is not counted in d, and its row
+                                ' A file that is already gone is not counted in deleted, and its row
                                 ' stays, so the summary reports a shortfall.
                                 If File.Exists(file_path) Then
                                     File.Delete(file_path)
                                     DataGridView_url_info.Rows.Remove(DataGridView_url_info.Rows(DataGridView_url_info.Rows.IndexOf(r)))
-                                    d += 1
+                                    deleted += 1
                                 End If
                             Catch ex As Exception
                             End Try
@@ -67,19 +67,19 @@ Partial Public Class Result_view
                             Next
                             If index > 0 Then
                                 Try
-                                    ' c grows once per file of the URL, not once per row.
+                                    ' attempted grows once per file of the URL, not once per row.
                                     For aa = 0 To temporary.urls(index).files.Count - 1
-                                        c += 1
+                                        attempted += 1
                                         Try
                                             cached_file = temporary.urls(index).files(aa)
                                             Dim file_path As String = cached_file.folder_name + "\" + cached_file.file_name
                                             If File.Exists(file_path) Then
                                                 File.Delete(file_path)
                                             End If
-                                            ' Unlike the first loop, d grows even when the file no
+                                            ' Unlike the first loop, deleted grows even when the file no
                                             ' longer exists. Only an exception from Delete leaves
                                             ' the file uncounted.
-                                            d += 1
+                                            deleted += 1
                                         Catch ex As Exception
                                             Continue For
                                         End Try
@@ -93,7 +93,7 @@ Partial Public Class Result_view
                             End If
                         Next
                         Panel_del_internet.Visible = False
-                        If c = d Then ' tot delete
+                        If attempted = deleted Then ' tot delete
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                             Try
                                 Dim i As Integer
@@ -130,8 +130,8 @@ Partial Public Class Result_view
                             Catch ex As Exception
                             End Try
                         Else
-                            ' For example, d = 3 and c = 5 show "3 file is deleted from 5 files".
-                            MessageBox.Show("" + d.ToString + " file is deleted from " + c.ToString + " files" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            ' For example, deleted = 3 and attempted = 5 show "3 file is deleted from 5 files".
+                            MessageBox.Show("" + deleted.ToString + " file is deleted from " + attempted.ToString + " files" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
                 End Select
             Else
@@ -153,24 +153,24 @@ Partial Public Class Result_view
                     Case Windows.Forms.DialogResult.Yes
 
                         For Each r As DataGridViewRow In DataGridView_cookie.SelectedRows
-                            c += 1
+                            attempted += 1
                             Try
                                 ' The cookie file is its folder (column 5) and its file name
                                 ' (column 3), as the cookie list's double click opens it.
                                 Dim file_path As String = r.Cells(5).Value + "\" + r.Cells(3).Value
-                                ' A cookie file that is already gone is not counted in d.
+                                ' A cookie file that is already gone is not counted in deleted.
                                 If File.Exists(file_path) Then
                                     File.Delete(file_path)
                                     DataGridView_cookie.Rows.Remove(r)
-                                    d += 1
+                                    deleted += 1
                                 End If
                             Catch ex As Exception
                             End Try
                         Next
-                        If c = d Then ' tot delete
+                        If attempted = deleted Then ' tot delete
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                         Else
-                            MessageBox.Show("" + d.ToString + " file is deleted from " + c.ToString + " files" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show("" + deleted.ToString + " file is deleted from " + attempted.ToString + " files" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
                 End Select
             Else
@@ -192,7 +192,7 @@ Partial Public Class Result_view
                     Case Windows.Forms.DialogResult.Yes
 
                         For Each r As DataGridViewRow In DataGridView_fav.SelectedRows
-                            c += 1
+                            attempted += 1
                             Try
                                 Dim file_path As String
                                 Dim n As New FAV()
@@ -209,15 +209,15 @@ Partial Public Class Result_view
                                 If File.Exists(file_path) Then
                                     File.Delete(file_path)
                                     DataGridView_fav.Rows.Remove(DataGridView_fav.Rows(DataGridView_fav.Rows.IndexOf(r)))
-                                    d += 1
+                                    deleted += 1
                                 End If
                             Catch ex As Exception
                             End Try
                         Next
-                        If c = d Then ' tot delete
+                        If attempted = deleted Then ' tot delete
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                         Else
-                            MessageBox.Show("" + d.ToString + " file is deleted from " + c.ToString + " files" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show("" + deleted.ToString + " file is deleted from " + attempted.ToString + " files" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
                 End Select
             Else
@@ -243,7 +243,7 @@ Partial Public Class Result_view
                         ' counted.
                         Dim typed_urls_key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\\Microsoft\\Internet Explorer\\TypedURLs", True)
                         For Each r As DataGridViewRow In DataGridView_typed_urls.SelectedRows
-                            c += 1
+                            attempted += 1
                             Try
                                 Dim value_name As String = DataGridView_typed_urls.Rows(DataGridView_typed_urls.Rows.IndexOf(r)).Cells(1).Value
                                 ' Column 1 shows the stored URL text, but DeleteValue needs the
@@ -261,7 +261,7 @@ Partial Public Class Result_view
                                     ' message is shown.
                                     typed_urls_key.DeleteValue(value_name)
                                     DataGridView_typed_urls.Rows.Remove(DataGridView_typed_urls.Rows(DataGridView_typed_urls.Rows.IndexOf(r)))
-                                    d += 1
+                                    deleted += 1
                                 Catch ex As Exception
                                     MsgBox(ex.Message)
                                 End Try
@@ -269,10 +269,10 @@ Partial Public Class Result_view
                             End Try
                         Next
                         If typed_urls_key IsNot Nothing Then typed_urls_key.Close()
-                        If c = d Then ' tot delete
+                        If attempted = deleted Then ' tot delete
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK, MessageBoxIcon.None)
                         Else
-                            MessageBox.Show("" + d.ToString + " Typed URL is deleted from " + c.ToString + " Typed URLs" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show("" + deleted.ToString + " Typed URL is deleted from " + attempted.ToString + " Typed URLs" + Environment.NewLine + " Please try again", "message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
 
                 End Select
@@ -298,8 +298,8 @@ Partial Public Class Result_view
 
                     Case Windows.Forms.DialogResult.Yes
                         For Each r As DataGridViewRow In DataGridView_internet_history.SelectedRows
-                            c += 1 'c = The amount of rows that are selected to be deleted,
-                            ' and d = The amount of rows that are actually deleted. 
+                            attempted += 1 'attempted = The amount of rows that are selected to be deleted,
+                            ' and deleted = The amount of rows that are actually deleted. 
 
 
                             'Delete url of the Internet history
@@ -321,7 +321,7 @@ Partial Public Class Result_view
                                         DataGridView_internet_history.Rows(
                                             DataGridView_internet_history.Rows.IndexOf(r)))
 
-                                    d += 1
+                                    deleted += 1
 
                                 Catch ex As Exception
                                     MsgBox(ex.Message)
@@ -333,14 +333,14 @@ Partial Public Class Result_view
 
 
                         'Message deletion status:
-                        If c = d Then
+                        If attempted = deleted Then
                             ' Deleted all:
                             MessageBox.Show("Process completed Successfully.", "Message", MessageBoxButtons.OK,
                                             MessageBoxIcon.None)
                         Else
                             ' Not deleted all:
                             MessageBox.Show(
-                                "" + d.ToString + " Internet History URLs is deleted from " + c.ToString +
+                                "" + deleted.ToString + " Internet History URLs is deleted from " + attempted.ToString +
                                 " Internet History URLs" + Environment.NewLine + " Please try again", "message",
                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
