@@ -207,7 +207,9 @@ Partial Public Class Result_view
                             Next
                         End If
                     Catch ex As Exception
-
+                        ' A backup that cannot be deleted stops this slot: the outer Catch shows
+                        ' why, and the slot is not counted as deleted.
+                        Throw
                     End Try
                     file_path = datagrid.Rows(i).Cells(3).Value.ToString
                     If File.Exists(file_path) = True Then
