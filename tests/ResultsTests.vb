@@ -245,6 +245,16 @@ Public Class ResultsTests
                          f.Close()
                      End Sub)
         Assert.Equal(folder & "\skin clip.avi", played)
+        ' Delete answered Cancel leaves the page with its own tiles, and a click still marks one.
+        Run(Sub()
+                RightClick(Tiles(view.Panel_video_view)(0))
+                view.menu_video_delete.PerformClick()
+            End Sub, Answer(DialogResult.Cancel))
+        Run(Sub()
+                Assert.Equal(1 + 5 * 2, view.Panel_video_view.Controls.Count)
+                Click(Tiles(view.Panel_video_view)(1))
+                Assert.True(Check(view.Panel_video_view, 1).Checked)
+            End Sub)
     End Sub
 
     <Fact>

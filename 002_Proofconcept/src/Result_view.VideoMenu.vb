@@ -38,7 +38,6 @@ Partial Public Class Result_view
         Select Case MessageBox.Show("Are you sure you want to delete the selected files?" _
                        , "Message", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             Case Windows.Forms.DialogResult.Yes
-                Panel_video_view.Controls.Clear()
                 Panel_del_video.Visible = True
                 Label_del_video.Text = "Performing Video Deletion …"
                 ' check_array and data_grid rows share indices. Rows are only removed after this
@@ -98,6 +97,7 @@ Partial Public Class Result_view
             Case Windows.Forms.DialogResult.Cancel
         End Select
         ' The current view is redrawn whatever the answer to the prompt was.
+        Panel_video_view.Controls.Clear()
         If CheckBox_video_skin.Checked = True Then
             fill_video_skin(datagrid_video1, no_of_video_pages_skin, Label_video_page_no, Panel_video_view, check_array, Label_video_page_count)
         Else
