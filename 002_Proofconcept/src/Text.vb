@@ -29,8 +29,6 @@ Public Class Text
                 RichTextBox1.SelectionColor = Color.Red
                 mach = mach.NextMatch
             End While
-            txtreader.Close()
-            txtreader.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Can not open the file...")
         Finally
